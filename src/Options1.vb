@@ -1,0 +1,87 @@
+Public Class Options1
+    Private Sub OptionsBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles OptionsBindingNavigatorSaveItem.Click
+        ' Validate pushes the focused control's pending edit into its binding, and EndEdit commits
+        ' the current row; without both, the last typed value is not saved.
+        Me.Validate()
+        Me.OptionsBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.DB1DataSet)
+
+    End Sub
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Fill runs first so the bound controls have a row to show.
+        Me.OptionsTableAdapter.Fill(Me.DB1DataSet.Options)
+        'Formater le formulaire Options1
+        ChangeOptions1FontsAndColors()
+
+        'Populate the ComboBox1 with colors
+        Dim i As String
+        Dim colors() As String = [Enum].GetNames(GetType(KnownColor))
+        For Each i In colors
+            ComboBox1.Items.Add(Color.FromName(i))
+        Next i
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click 'Change Fonts for Options1 Form
+        'Set a font then set the new font to all the textbox, label on the form change the Fonts name and size.
+        Dim aFontDialog As New FontDialog
+        If aFontDialog.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
+            Exit Sub
+        Else
+            FontNameTextBox.Font = aFontDialog.Font
+            ' Only the font name goes into a bound field; the size and style boxes take the new
+            ' font for display only.
+            FontNameTextBox.Text = aFontDialog.Font.Name.ToString
+            FontSizeTextBox.Font = aFontDialog.Font
+            FontStyleTextBox.Font = aFontDialog.Font
+            FontColorTextBox.Font = aFontDialog.Font
+            Button1.Font = aFontDialog.Font
+            ResetToDefaultButton.Font = aFontDialog.Font
+            ComboBox1.Font = aFontDialog.Font
+            Label7.Font = aFontDialog.Font
+            CheckBoxEdu.Font = aFontDialog.Font
+            CheckBoxGov.Font = aFontDialog.Font
+            CheckBoxUs.Font = aFontDialog.Font
+            Label9.Font = aFontDialog.Font
+            CheckBoxInternational.Font = aFontDialog.Font
+            CheckBoxRemoveDuplicates.Font = aFontDialog.Font
+        End If
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs)
+        'Set a ColorDialog
+        ColorDialog1.ShowDialog()
+        BackColor = ColorDialog1.Color
+    End Sub
+
+    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
+        'Change the color selecting a color name in a comboBox1
+        Me.BackColor = System.Drawing.ColorTranslator.FromHtml(ComboBox1.Text)
+    End Sub
+
+    Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
+        MsgBox("Before changes take effect you need to restart the program.")
+        Me.Validate()
+        Me.OptionsBindingSource.EndEdit()
+        Try
+            Me.TableAdapterManager.UpdateAll(Me.DB1DataSet)
+        Catch ex As Exception
+
+        End Try
+        Me.Close()
+    End Sub
+
+    Private Sub ButtonCancel_Click(sender As Object, e As EventArgs) Handles ButtonCancel.Click
+        Me.Close()
+    End Sub
+
+    Private Sub ResetToDefaultButton_Click(sender As Object, e As EventArgs) Handles ResetToDefaultButton.Click
+        FontNameTextBox.Text = "Calibri"
+        FontSizeTextBox.Text = "10"
+        FontColorTextBox.Text = "Black"
+        ' The form colour is set directly, and ComboBox1.Text carries the value into the bound
+        ' "Back Color" column once Save commits it.
+        Me.BackColor = Color.FromName("SteelBlue")
+        ComboBox1.Text = "SteelBlue"
+    End Sub
+End Class

@@ -1,0 +1,61 @@
+Partial Class PARSE
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Public WithEvents PictureBox2 As PictureBox
+    Friend WithEvents OpenFileDialog1 As OpenFileDialog
+    Friend WithEvents PanelExcludeTopLevelDomains As Panel
+    Friend WithEvents TrackBar1 As TrackBar
+    Friend WithEvents CheckBoxUs As CheckBox
+    Friend WithEvents CheckBoxGov As CheckBox
+    Friend WithEvents CheckBoxEdu As CheckBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents PanelHeader As Panel
+    Friend WithEvents PanelTrackBar As Panel
+    Friend WithEvents Label10 As Label
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents PanelStats As Panel
+    Friend WithEvents ProgressBar1 As ProgressBar
+    Friend WithEvents Label8 As Label
+    Friend WithEvents CheckBoxInternational As CheckBox
+    Friend WithEvents Button5 As Button
+    Friend WithEvents Button6 As Button
+    Friend WithEvents Button7 As Button
+    Friend WithEvents Button8 As Button
+    Friend WithEvents Button9 As Button
+    Friend WithEvents Label11 As Label
+
+    Friend WithEvents DB1DataSet As ElveZo.DB1DataSet
+    Friend WithEvents OptionsBindingSource As BindingSource
+    Friend WithEvents OptionsTableAdapter As ElveZo.DB1DataSetTableAdapters.OptionsTableAdapter
+    Friend WithEvents TableAdapterManager As ElveZo.DB1DataSetTableAdapters.TableAdapterManager
+    Friend WithEvents OptionsBindingNavigator As BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As ToolStripSeparator
+    Friend WithEvents OptionsBindingNavigatorSaveItem As ToolStripButton
+    Friend WithEvents IDTextBox As TextBox
+    Friend WithEvents FontNameTextBox As TextBox
+    Friend WithEvents FontSizeTextBox As TextBox
+    Friend WithEvents FontStyleTextBox As TextBox
+    Friend WithEvents FontColorTextBox As TextBox
+    Friend WithEvents Back_ColorTextBox As TextBox
+    Friend WithEvents BackColorLabel As Label
+    Friend WithEvents FontColorLabel As Label
+    Friend WithEvents IDLabel As Label
+    Friend WithEvents FontStyleLabel As Label
+    Friend WithEvents FontSizeLabel As Label
+    Friend WithEvents FontNameLabel As Label
+    Friend WithEvents Button2 As Button
+    Friend WithEvents CheckBoxRemoveDuplicates As CheckBox
+    Friend WithEvents ButtonOpen As Button
+End Class

@@ -5,9 +5,6 @@ Imports System.IO
 Partial Public Class PARSE
     Inherits System.Windows.Forms.Form
 
-    Dim LineLen As Short
-    Dim TextLine1
-
     Public Shared Property DefInstance() As PARSE
         Get
             ' A closed form is disposed, so a new instance is built on next access.

@@ -14,11 +14,11 @@ Public Class Options1
         'Formater le formulaire Options1
         ChangeOptions1FontsAndColors()
 
-        'Populate the ComboBox1 with colors
+        'Populate the ComboBox1 with the colour names
         Dim i As String
         Dim colors() As String = [Enum].GetNames(GetType(KnownColor))
         For Each i In colors
-            ComboBox1.Items.Add(Color.FromName(i))
+            ComboBox1.Items.Add(i)
         Next i
     End Sub
 
@@ -62,6 +62,11 @@ Public Class Options1
     Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
         MsgBox("Before changes take effect you need to restart the program.")
         Me.Validate()
+        ' Mono's Validate does nothing and its EndEdit does not read the controls, so the values
+        ' that Reset to Defaults and Change Fonts put in the fields are written to the row here.
+        For Each Field As Binding In Me.OptionsBindingSource.CurrencyManager.Bindings
+            Field.WriteValue()
+        Next
         Me.OptionsBindingSource.EndEdit()
         Try
             Me.TableAdapterManager.UpdateAll(Me.DB1DataSet)

@@ -102,7 +102,7 @@ Partial Public Class PARSE
 
 
         Current1 = OpenFileDialog1.FileName
-        ActiveForm.Text = Current1
+        Me.Text = Current1
 
         FileClose(1)
 

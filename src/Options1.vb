@@ -1,8 +1,13 @@
 Public Class Options1
     Private Sub OptionsBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles OptionsBindingNavigatorSaveItem.Click
         ' Validate pushes the focused control's pending edit into its binding, and EndEdit commits
-        ' the current row; without both, the last typed value is not saved.
+        ' the current row. Mono's Validate does nothing, so each binding, the .EDU box's too, writes its control here.
         Me.Validate()
+        For Each Fields As BindingsCollection In {Me.OptionsBindingSource.CurrencyManager.Bindings, Me.CheckBoxEdu.DataBindings}
+            For Each Field As Binding In Fields
+                Field.WriteValue()
+            Next
+        Next
         Me.OptionsBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DB1DataSet)
 

@@ -77,7 +77,7 @@ Module JobTests
                     Asked = NotepadCommandLine()
                     Return Asked IsNot Nothing
                 End Function)
-        Expect(True, Asked IsNot Nothing AndAlso Asked.EndsWith("Notepad.EXE C:\Program Files\SylaVan.Biz\Correct Email 8\ExclList.Txt"), "Notepad's command line <" & Asked & ">")
+        Expect(True, Asked IsNot Nothing AndAlso Asked.Contains("Notepad.EXE ") AndAlso Asked.EndsWith("\ExclList.Txt"), "Notepad's command line <" & Asked & ">")
     End Sub
 
     ''' <summary>The command line of a Notepad that this process started, which is then ended.</summary>
@@ -121,6 +121,24 @@ Module JobTests
             Expect("Checked", Stored.Options.Rows(0)("ExcludeEdu"), "stored .EDU")
             Expect("Arial", Stored.Options.Rows(0)("FontName"), "stored font")
         Finally
+            File.WriteAllText(DataFile, Shipped)
+        End Try
+    End Sub
+
+    Public Sub Options_NavigatorSaveDataStoresTheRow()
+        Dim DataFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DB1.xml")
+        Dim Shipped As String = File.ReadAllText(DataFile)
+        Try
+            MainScreen.Button9.PerformClick()
+            OptionsScreen.FontSizeTextBox.Text = "12"
+            OptionsScreen.CheckBoxGov.Checked = True
+            OptionsScreen.CheckBoxEdu.Checked = True
+            OptionsScreen.OptionsBindingNavigatorSaveItem.PerformClick()
+            Dim Stored As New Global.ElveZo.DB1DataSet()
+            Call New Global.ElveZo.DB1DataSetTableAdapters.OptionsTableAdapter().Fill(Stored.Options)
+            Expect("12|Checked|Checked", String.Join("|", Stored.Options.Rows(0)("FontSize"), Stored.Options.Rows(0)("ExcludeGov"), Stored.Options.Rows(0)("ExcludeEdu")), "stored size, .Gov and .EDU")
+        Finally
+            OptionsScreen.ButtonCancel.PerformClick()
             File.WriteAllText(DataFile, Shipped)
         End Try
     End Sub

@@ -1,16 +1,23 @@
 Public Class Options1
     Private Sub OptionsBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles OptionsBindingNavigatorSaveItem.Click
         ' Validate pushes the focused control's pending edit into its binding, and EndEdit commits
-        ' the current row. Mono's Validate does nothing, so each binding, the .EDU box's too, writes its control here.
+        ' the current row. Mono's Validate does nothing, so WriteFieldsToRow does its part.
         Me.Validate()
+        WriteFieldsToRow()
+        Me.OptionsBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.DB1DataSet)
+
+    End Sub
+
+    ' Mono's Validate does nothing and its EndEdit does not read the controls, so each binding,
+    ' the .EDU box's too, writes its control's value to the row here: what is typed, ticked or
+    ' picked, and what Reset to Defaults and Change Fonts put in the fields.
+    Private Sub WriteFieldsToRow()
         For Each Fields As BindingsCollection In {Me.OptionsBindingSource.CurrencyManager.Bindings, Me.CheckBoxEdu.DataBindings}
             For Each Field As Binding In Fields
                 Field.WriteValue()
             Next
         Next
-        Me.OptionsBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.DB1DataSet)
-
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -67,11 +74,7 @@ Public Class Options1
     Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
         MsgBox("Before changes take effect you need to restart the program.")
         Me.Validate()
-        ' Mono's Validate does nothing and its EndEdit does not read the controls, so the values
-        ' that Reset to Defaults and Change Fonts put in the fields are written to the row here.
-        For Each Field As Binding In Me.OptionsBindingSource.CurrencyManager.Bindings
-            Field.WriteValue()
-        Next
+        WriteFieldsToRow()
         Me.OptionsBindingSource.EndEdit()
         Try
             Me.TableAdapterManager.UpdateAll(Me.DB1DataSet)

@@ -102,45 +102,38 @@ Module JobTests
     End Sub
 
     Public Sub Options_SaveStoresTheRowInTheDataFile()
-        Dim DataFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DB1.xml")
-        Dim Shipped As String = File.ReadAllText(DataFile)
-        Try
-            MainScreen.Button9.PerformClick()
-            ' Change Fonts puts the chosen name in the field this way.
-            OptionsScreen.FontNameTextBox.Text = "Arial"
-            OptionsScreen.CheckBoxEdu.Focus()
-            OptionsScreen.CheckBoxEdu.Checked = True
-            OptionsScreen.ComboBox1.Focus()
-            OptionsScreen.ComboBox1.SelectedItem = "Aquamarine"
-            Expect(Color.Aquamarine.ToArgb(), OptionsScreen.BackColor.ToArgb(), "picked colour")
-            Expect("Before changes take effect you need to restart the program.", MessageOf(Sub() Click(OptionsScreen.ButtonSave)), "message")
-            Expect(False, OptionsScreen.Visible, "options screen open")
-            Dim Stored As New Global.ElveZo.DB1DataSet()
-            Call New Global.ElveZo.DB1DataSetTableAdapters.OptionsTableAdapter().Fill(Stored.Options)
-            Expect("Aquamarine", Stored.Options.Rows(0)("Back Color"), "stored back colour")
-            Expect("Checked", Stored.Options.Rows(0)("ExcludeEdu"), "stored .EDU")
-            Expect("Arial", Stored.Options.Rows(0)("FontName"), "stored font")
-        Finally
-            File.WriteAllText(DataFile, Shipped)
-        End Try
+        Dim Stored = StoredOptionsAfter(
+            Sub()
+                MainScreen.Button9.PerformClick()
+                ' Change Fonts puts the chosen name in the field this way.
+                OptionsScreen.FontNameTextBox.Text = "Arial"
+                OptionsScreen.CheckBoxEdu.Focus()
+                OptionsScreen.CheckBoxEdu.Checked = True
+                OptionsScreen.ComboBox1.Focus()
+                OptionsScreen.ComboBox1.SelectedItem = "Aquamarine"
+                Expect(Color.Aquamarine.ToArgb(), OptionsScreen.BackColor.ToArgb(), "picked colour")
+                Expect("Before changes take effect you need to restart the program.", MessageOf(Sub() Click(OptionsScreen.ButtonSave)), "message")
+                Expect(False, OptionsScreen.Visible, "options screen open")
+            End Sub)
+        Expect("Aquamarine", Stored("Back Color"), "stored back colour")
+        Expect("Checked", Stored("ExcludeEdu"), "stored .EDU")
+        Expect("Arial", Stored("FontName"), "stored font")
     End Sub
 
     Public Sub Options_NavigatorSaveDataStoresTheRow()
-        Dim DataFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DB1.xml")
-        Dim Shipped As String = File.ReadAllText(DataFile)
-        Try
-            MainScreen.Button9.PerformClick()
-            OptionsScreen.FontSizeTextBox.Text = "12"
-            OptionsScreen.CheckBoxGov.Checked = True
-            OptionsScreen.CheckBoxEdu.Checked = True
-            OptionsScreen.OptionsBindingNavigatorSaveItem.PerformClick()
-            Dim Stored As New Global.ElveZo.DB1DataSet()
-            Call New Global.ElveZo.DB1DataSetTableAdapters.OptionsTableAdapter().Fill(Stored.Options)
-            Expect("12|Checked|Checked", String.Join("|", Stored.Options.Rows(0)("FontSize"), Stored.Options.Rows(0)("ExcludeGov"), Stored.Options.Rows(0)("ExcludeEdu")), "stored size, .Gov and .EDU")
-        Finally
-            OptionsScreen.ButtonCancel.PerformClick()
-            File.WriteAllText(DataFile, Shipped)
-        End Try
+        Dim Stored = StoredOptionsAfter(
+            Sub()
+                MainScreen.Button9.PerformClick()
+                Try
+                    OptionsScreen.FontSizeTextBox.Text = "12"
+                    OptionsScreen.CheckBoxGov.Checked = True
+                    OptionsScreen.CheckBoxEdu.Checked = True
+                    OptionsScreen.OptionsBindingNavigatorSaveItem.PerformClick()
+                Finally
+                    OptionsScreen.ButtonCancel.PerformClick()
+                End Try
+            End Sub)
+        Expect("12|Checked|Checked", String.Join("|", Stored("FontSize"), Stored("ExcludeGov"), Stored("ExcludeEdu")), "stored size, .Gov and .EDU")
     End Sub
 
     Public Sub Options_ResetToDefaults()

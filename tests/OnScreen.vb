@@ -115,6 +115,20 @@ Module OnScreen
         Return String.Join("|", MiniExcel.Query(FileName).Select(Function(Row) Convert.ToString(CType(Row, IDictionary(Of String, Object))("A"))))
     End Function
 
+    ''' <summary>Runs Job, reads back the Options row it stored in DB1.xml, and puts the shipped file back.</summary>
+    Public Function StoredOptionsAfter(Job As Action) As System.Data.DataRow
+        Dim DataFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DB1.xml")
+        Dim Shipped As String = File.ReadAllText(DataFile)
+        Try
+            Job()
+            Dim Stored As New Global.ElveZo.DB1DataSet()
+            Call New Global.ElveZo.DB1DataSetTableAdapters.OptionsTableAdapter().Fill(Stored.Options)
+            Return Stored.Options.Rows(0)
+        Finally
+            File.WriteAllText(DataFile, Shipped)
+        End Try
+    End Function
+
     ''' <summary>Clear, then Open on FileName.</summary>
     Public Sub Open(FileName As String)
         MainScreen.Button8.PerformClick()

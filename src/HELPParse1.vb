@@ -39,30 +39,29 @@ Partial Friend Class HELPParse1 : Inherits Form
 
     Private Sub HELPParse1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Fill must run before the font lines below, because they read the first Options row
-        ' through the bound text boxes. If the table is empty, those boxes hold no text and the
-        ' size conversion throws.
+        ' through the bound text boxes.
         Me.OptionsTableAdapter.Fill(Me.DB1DataSet.Options)
 
-        ' FontSize must be whole-number text: "12" gives a 12-point font, while "10.5" throws a
-        ' FormatException. The FontStyle column is not read, so every font set here is bold.
-        Me.IDTextBox.Font = New Font(FontNameTextBox.Text, System.Convert.ToInt32(FontSizeTextBox.Text.ToString()), FontStyle.Bold)
+        ' FontSizeOf takes "12" or "10.5", and gives 10 for an empty size. The FontStyle column is
+        ' not read, so every font set here is bold.
+        Me.IDTextBox.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
 
-        Me.FontNameTextBox.Font = New Font(FontNameTextBox.Text, System.Convert.ToInt32(FontSizeTextBox.Text.ToString()), FontStyle.Bold)
-        Me.FontNameTextBox.Font = New Font(FontNameTextBox.Text, System.Convert.ToInt32(FontSizeTextBox.Text.ToString()), FontStyle.Bold)
-        Me.FontSizeTextBox.Font = New Font(FontNameTextBox.Text, System.Convert.ToInt32(FontSizeTextBox.Text.ToString()), FontStyle.Bold)
-        Me.FontStyleTextBox.Font = New Font(FontNameTextBox.Text, System.Convert.ToInt32(FontSizeTextBox.Text.ToString()), FontStyle.Bold)
-        Me.FontColorTextBox.Font = New Font(FontNameTextBox.Text, System.Convert.ToInt32(FontSizeTextBox.Text.ToString()), FontStyle.Bold)
-        Me.Back_ColorTextBox.Font = New Font(FontNameTextBox.Text, System.Convert.ToInt32(FontSizeTextBox.Text.ToString()), FontStyle.Bold)
-        Me.IDLabel.Font = New Font(FontNameTextBox.Text, System.Convert.ToInt32(FontSizeTextBox.Text.ToString()), FontStyle.Bold)
+        Me.FontNameTextBox.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
+        Me.FontNameTextBox.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
+        Me.FontSizeTextBox.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
+        Me.FontStyleTextBox.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
+        Me.FontColorTextBox.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
+        Me.Back_ColorTextBox.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
+        Me.IDLabel.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
         'labels
-        Me.FontNameLabel.Font = New Font(FontNameTextBox.Text, System.Convert.ToInt32(FontSizeTextBox.Text.ToString()), FontStyle.Bold)
-        Me.FontStyleLabel.Font = New Font(FontNameTextBox.Text, System.Convert.ToInt32(FontSizeTextBox.Text.ToString()), FontStyle.Bold)
-        Me.FontSizeLabel.Font = New Font(FontNameTextBox.Text, System.Convert.ToInt32(FontSizeTextBox.Text.ToString()), FontStyle.Bold)
-        Me.FontColorLabel.Font = New Font(FontNameTextBox.Text, System.Convert.ToInt32(FontSizeTextBox.Text.ToString()), FontStyle.Bold)
-        Me.BackColorLabel.Font = New Font(FontNameTextBox.Text, System.Convert.ToInt32(FontSizeTextBox.Text.ToString()), FontStyle.Bold)
+        Me.FontNameLabel.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
+        Me.FontStyleLabel.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
+        Me.FontSizeLabel.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
+        Me.FontColorLabel.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
+        Me.BackColorLabel.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
         'buttons
-        Me.Button1.Font = New Font(FontNameTextBox.Text, System.Convert.ToInt32(FontSizeTextBox.Text.ToString()), FontStyle.Bold)
-        Me.Button2.Font = New Font(FontNameTextBox.Text, System.Convert.ToInt32(FontSizeTextBox.Text.ToString()), FontStyle.Bold)
+        Me.Button1.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
+        Me.Button2.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
 
         ' The colour text may be an HTML hex value such as "#F5F5DC" or a known colour name such
         ' as "Beige".

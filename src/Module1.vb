@@ -8,53 +8,52 @@ Module Module1
     Public Sub ChangeParseFontsAndColors()
 
         ' Each New Font reads the text boxes again. Refonting FontSizeTextBox does not change its
-        ' Text, so every control gets the same size. Convert.ToInt32 accepts only whole numbers,
-        ' so "9.5" or an empty box throws FormatException on the first line and no control in the
-        ' block changes. A size of 0 or less makes the Font constructor throw ArgumentException.
-        ' An unknown font name does not throw; GDI+ substitutes a default family.
+        ' Text, so every control gets the same size. FontSizeOf takes whole and fractional sizes
+        ' and gives 10 for an empty box. An unknown font name does not throw; GDI+ substitutes a
+        ' default family.
         If PARSE.FontStyleTextBox.Text.ToString = "Bold" Then
 
-            PARSE.IDTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.FontNameTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.FontNameTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.FontSizeTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.FontStyleTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.FontColorTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.Back_ColorTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
+            PARSE.IDTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.FontNameTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.FontNameTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.FontSizeTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.FontStyleTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.FontColorTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.Back_ColorTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
 
-            PARSE.IDLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.FontNameLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.FontStyleLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.FontSizeLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.FontColorLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.BackColorLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.Button1.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
+            PARSE.IDLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.FontNameLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.FontStyleLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.FontSizeLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.FontColorLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.BackColorLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.Button1.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
 
-            PARSE.List1.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.List2.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.List3.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.Label1.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.Label2.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.Label3.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.Label4.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.Label5.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.Label6.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.Label7.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.Label8.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.Label9.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.Label10.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.ExecutionTimeLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.ExecutionTimeCounterLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.TrackBar1.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.CheckBoxEdu.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.CheckBoxGov.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.CheckBoxInternational.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.CheckBoxUs.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.CheckBoxRemoveDuplicates.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.EXCLUDE.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.INIT.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.REJECTS.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.CORRECTED.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
+            PARSE.List1.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.List2.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.List3.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.Label1.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.Label2.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.Label3.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.Label4.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.Label5.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.Label6.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.Label7.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.Label8.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.Label9.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.Label10.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.ExecutionTimeLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.ExecutionTimeCounterLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.TrackBar1.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.CheckBoxEdu.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.CheckBoxGov.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.CheckBoxInternational.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.CheckBoxUs.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.CheckBoxRemoveDuplicates.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.EXCLUDE.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.INIT.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.REJECTS.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.CORRECTED.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
             ' ColorTranslator.FromHtml accepts "#RRGGBB" hex or a known colour name. An
             ' unrecognised value throws here, after all the fonts above are already applied.
             PARSE.BackColor = System.Drawing.ColorTranslator.FromHtml(PARSE.Back_ColorTextBox.Text)
@@ -65,48 +64,48 @@ Module Module1
         ' match because the style is compared for equality.
         If PARSE.FontStyleTextBox.Text.ToString = "Regular" Then
 
-            PARSE.IDTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.FontNameTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.FontNameTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.FontSizeTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.FontStyleTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.FontColorTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.Back_ColorTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
+            PARSE.IDTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.FontNameTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.FontNameTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.FontSizeTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.FontStyleTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.FontColorTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.Back_ColorTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
 
-            PARSE.IDLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.FontNameLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.FontStyleLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.FontSizeLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.FontColorLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.BackColorLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.Button1.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
+            PARSE.IDLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.FontNameLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.FontStyleLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.FontSizeLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.FontColorLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.BackColorLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.Button1.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
 
-            PARSE.List1.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.List2.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.List3.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.Label1.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.Label2.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.Label3.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.Label4.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.Label5.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.Label6.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.Label7.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.Label8.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.Label9.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.Label10.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
+            PARSE.List1.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.List2.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.List3.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.Label1.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.Label2.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.Label3.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.Label4.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.Label5.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.Label6.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.Label7.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.Label8.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.Label9.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.Label10.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
 
-            PARSE.ExecutionTimeLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.ExecutionTimeCounterLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.TrackBar1.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.CheckBoxEdu.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.CheckBoxGov.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.CheckBoxInternational.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.CheckBoxUs.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.CheckBoxRemoveDuplicates.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.EXCLUDE.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.INIT.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.REJECTS.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            PARSE.CORRECTED.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Regular)
+            PARSE.ExecutionTimeLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.ExecutionTimeCounterLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.TrackBar1.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.CheckBoxEdu.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.CheckBoxGov.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.CheckBoxInternational.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.CheckBoxUs.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.CheckBoxRemoveDuplicates.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.EXCLUDE.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.INIT.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.REJECTS.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.CORRECTED.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
             PARSE.BackColor = System.Drawing.ColorTranslator.FromHtml(PARSE.Back_ColorTextBox.Text)
 
         End If
@@ -114,48 +113,48 @@ Module Module1
         ' Italic counterpart of the two blocks above.
         If PARSE.FontStyleTextBox.Text.ToString = "Italic" Then
 
-            PARSE.IDTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.FontNameTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.FontNameTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.FontSizeTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.FontStyleTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.FontColorTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.Back_ColorTextBox.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
+            PARSE.IDTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.FontNameTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.FontNameTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.FontSizeTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.FontStyleTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.FontColorTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.Back_ColorTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
 
-            PARSE.IDLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.FontNameLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.FontStyleLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.FontSizeLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.FontColorLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.BackColorLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.Button1.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
+            PARSE.IDLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.FontNameLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.FontStyleLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.FontSizeLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.FontColorLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.BackColorLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.Button1.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
 
-            PARSE.List1.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.List2.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.List3.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.Label1.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.Label2.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.Label3.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.Label4.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.Label5.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.Label6.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.Label7.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.Label8.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.Label9.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.Label10.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
+            PARSE.List1.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.List2.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.List3.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.Label1.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.Label2.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.Label3.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.Label4.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.Label5.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.Label6.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.Label7.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.Label8.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.Label9.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.Label10.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
 
-            PARSE.ExecutionTimeLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.ExecutionTimeCounterLabel.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.TrackBar1.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.CheckBoxEdu.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.CheckBoxGov.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.CheckBoxInternational.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.CheckBoxUs.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.CheckBoxRemoveDuplicates.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            PARSE.EXCLUDE.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.INIT.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.REJECTS.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            PARSE.CORRECTED.Font = New Font(PARSE.FontNameTextBox.Text, Convert.ToInt32(PARSE.FontSizeTextBox.Text.ToString), FontStyle.Italic)
+            PARSE.ExecutionTimeLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.ExecutionTimeCounterLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.TrackBar1.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.CheckBoxEdu.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.CheckBoxGov.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.CheckBoxInternational.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.CheckBoxUs.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.CheckBoxRemoveDuplicates.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.EXCLUDE.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.INIT.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.REJECTS.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.CORRECTED.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
             PARSE.BackColor = System.Drawing.ColorTranslator.FromHtml(PARSE.Back_ColorTextBox.Text)
 
         End If
@@ -169,24 +168,24 @@ Module Module1
 
         If Options1.FontStyleTextBox.Text.ToString = "Bold" Then
 
-            Options1.IDTextBox.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            Options1.FontNameTextBox.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            Options1.FontNameTextBox.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            Options1.FontSizeTextBox.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            Options1.FontStyleTextBox.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            Options1.FontColorTextBox.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
+            Options1.IDTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
+            Options1.FontNameTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
+            Options1.FontNameTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
+            Options1.FontSizeTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
+            Options1.FontStyleTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
+            Options1.FontColorTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
 
-            Options1.IDLabel.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            Options1.FontNameLabel.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            Options1.FontStyleLabel.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            Options1.FontSizeLabel.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            Options1.FontColorLabel.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            Options1.BackColorLabel.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            Options1.Button1.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
+            Options1.IDLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
+            Options1.FontNameLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
+            Options1.FontStyleLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
+            Options1.FontSizeLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
+            Options1.FontColorLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
+            Options1.BackColorLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
+            Options1.Button1.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
 
             ' ComboBox1 is refonted along with the text boxes, so its list uses the chosen style
             ' as well.
-            Options1.ComboBox1.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
+            Options1.ComboBox1.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
             ' The colour text is read from ComboBox1, so the combo box must hold a value FromHtml
             ' understands, such as "#FFFFFF" or "White".
             Options1.BackColor = System.Drawing.ColorTranslator.FromHtml(Options1.ComboBox1.Text)
@@ -195,44 +194,44 @@ Module Module1
 
         If Options1.FontStyleTextBox.Text.ToString = "Regular" Then
 
-            Options1.IDTextBox.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            Options1.FontNameTextBox.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            Options1.FontNameTextBox.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            Options1.FontSizeTextBox.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            Options1.FontStyleTextBox.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            Options1.FontColorTextBox.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
+            Options1.IDTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
+            Options1.FontNameTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
+            Options1.FontNameTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
+            Options1.FontSizeTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
+            Options1.FontStyleTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
+            Options1.FontColorTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
 
-            Options1.IDLabel.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            Options1.FontNameLabel.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            Options1.FontStyleLabel.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            Options1.FontSizeLabel.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            Options1.FontColorLabel.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            Options1.BackColorLabel.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            Options1.Button1.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
+            Options1.IDLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
+            Options1.FontNameLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
+            Options1.FontStyleLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
+            Options1.FontSizeLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
+            Options1.FontColorLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
+            Options1.BackColorLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
+            Options1.Button1.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
 
-            Options1.ComboBox1.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
+            Options1.ComboBox1.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
             Options1.BackColor = System.Drawing.ColorTranslator.FromHtml(Options1.ComboBox1.Text)
 
         End If
 
         If Options1.FontStyleTextBox.Text.ToString = "Italic" Then
 
-            Options1.IDTextBox.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            Options1.FontNameTextBox.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            Options1.FontNameTextBox.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            Options1.FontSizeTextBox.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            Options1.FontStyleTextBox.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            Options1.FontColorTextBox.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
+            Options1.IDTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
+            Options1.FontNameTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
+            Options1.FontNameTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
+            Options1.FontSizeTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
+            Options1.FontStyleTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
+            Options1.FontColorTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
 
-            Options1.IDLabel.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            Options1.FontNameLabel.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            Options1.FontStyleLabel.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            Options1.FontSizeLabel.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            Options1.FontColorLabel.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            Options1.BackColorLabel.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            Options1.Button1.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
+            Options1.IDLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
+            Options1.FontNameLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
+            Options1.FontStyleLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
+            Options1.FontSizeLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
+            Options1.FontColorLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
+            Options1.BackColorLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
+            Options1.Button1.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
 
-            Options1.ComboBox1.Font = New Font(Options1.FontNameTextBox.Text, Convert.ToInt32(Options1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
+            Options1.ComboBox1.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
             Options1.BackColor = System.Drawing.ColorTranslator.FromHtml(Options1.ComboBox1.Text)
 
         End If
@@ -246,21 +245,21 @@ Module Module1
 
         If HELPParse1.FontStyleTextBox.Text.ToString = "Bold" Then
 
-            HELPParse1.IDTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            HELPParse1.FontNameTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            HELPParse1.FontNameTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            HELPParse1.FontSizeTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            HELPParse1.FontStyleTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            HELPParse1.FontColorTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            HELPParse1.Back_ColorTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
+            HELPParse1.IDTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
+            HELPParse1.FontNameTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
+            HELPParse1.FontNameTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
+            HELPParse1.FontSizeTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
+            HELPParse1.FontStyleTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
+            HELPParse1.FontColorTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
+            HELPParse1.Back_ColorTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
 
-            HELPParse1.IDLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            HELPParse1.FontNameLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            HELPParse1.FontStyleLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            HELPParse1.FontSizeLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            HELPParse1.FontColorLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            HELPParse1.BackColorLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
-            HELPParse1.Button1.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Bold)
+            HELPParse1.IDLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
+            HELPParse1.FontNameLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
+            HELPParse1.FontStyleLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
+            HELPParse1.FontSizeLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
+            HELPParse1.FontColorLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
+            HELPParse1.BackColorLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
+            HELPParse1.Button1.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
 
             ' Runs after the fonts, so an invalid colour text throws with the new fonts already in
             ' place.
@@ -270,21 +269,21 @@ Module Module1
 
         If HELPParse1.FontStyleTextBox.Text.ToString = "Regular" Then
 
-            HELPParse1.IDTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            HELPParse1.FontNameTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            HELPParse1.FontNameTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            HELPParse1.FontSizeTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            HELPParse1.FontStyleTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            HELPParse1.FontColorTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            HELPParse1.Back_ColorTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
+            HELPParse1.IDTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
+            HELPParse1.FontNameTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
+            HELPParse1.FontNameTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
+            HELPParse1.FontSizeTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
+            HELPParse1.FontStyleTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
+            HELPParse1.FontColorTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
+            HELPParse1.Back_ColorTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
 
-            HELPParse1.IDLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            HELPParse1.FontNameLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            HELPParse1.FontStyleLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            HELPParse1.FontSizeLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            HELPParse1.FontColorLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            HELPParse1.BackColorLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
-            HELPParse1.Button1.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Regular)
+            HELPParse1.IDLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
+            HELPParse1.FontNameLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
+            HELPParse1.FontStyleLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
+            HELPParse1.FontSizeLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
+            HELPParse1.FontColorLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
+            HELPParse1.BackColorLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
+            HELPParse1.Button1.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
 
             HELPParse1.BackColor = System.Drawing.ColorTranslator.FromHtml(HELPParse1.Back_ColorTextBox.Text)
 
@@ -292,21 +291,21 @@ Module Module1
 
         If HELPParse1.FontStyleTextBox.Text.ToString = "Italic" Then
 
-            HELPParse1.IDTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            HELPParse1.FontNameTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            HELPParse1.FontNameTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            HELPParse1.FontSizeTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            HELPParse1.FontStyleTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            HELPParse1.FontColorTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            HELPParse1.Back_ColorTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
+            HELPParse1.IDTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)
+            HELPParse1.FontNameTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)
+            HELPParse1.FontNameTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)
+            HELPParse1.FontSizeTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)
+            HELPParse1.FontStyleTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)
+            HELPParse1.FontColorTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)
+            HELPParse1.Back_ColorTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)
 
-            HELPParse1.IDLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            HELPParse1.FontNameLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            HELPParse1.FontStyleLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            HELPParse1.FontSizeLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            HELPParse1.FontColorLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            HELPParse1.BackColorLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
-            HELPParse1.Button1.Font = New Font(HELPParse1.FontNameTextBox.Text, Convert.ToInt32(HELPParse1.FontSizeTextBox.Text.ToString), FontStyle.Italic)
+            HELPParse1.IDLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)
+            HELPParse1.FontNameLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)
+            HELPParse1.FontStyleLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)
+            HELPParse1.FontSizeLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)
+            HELPParse1.FontColorLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)
+            HELPParse1.BackColorLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)
+            HELPParse1.Button1.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)
 
             HELPParse1.BackColor = System.Drawing.ColorTranslator.FromHtml(HELPParse1.Back_ColorTextBox.Text)
 
@@ -329,22 +328,22 @@ Module Module1
 
         ' The bands are tested in order with no early exit, so where two overlap the last matching
         ' block decides the sizes. Widths of 1100 or less match nothing and keep the designer
-        ' layout. In this band the lists and progress bar are 4 pixels narrower than the panels
-        ' (1331 against 1335).
+        ' layout. In this band the panels are 31 pixels narrower than the screen (1335 at 1366)
+        ' and the lists and progress bar 4 pixels narrower than the panels.
         If Width > 1100 And Width <= 1366 Then
-            PARSE.Panel1.Width = 1335
-            PARSE.List1.Width = 1331
-            PARSE.List2.Width = 1331
-            PARSE.List3.Width = 1331
-            PARSE.PanelExcludeTopLevelDomains.Width = 1335
-            PARSE.PanelStats.Width = 1335
-            PARSE.PanelHeader.Width = 1335
-            PARSE.PanelTrackBar.Width = 1335
-            PARSE.ProgressBar1.Width = 1331
+            PARSE.Panel1.Width = Width - 31
+            PARSE.List1.Width = Width - 35
+            PARSE.List2.Width = Width - 35
+            PARSE.List3.Width = Width - 35
+            PARSE.PanelExcludeTopLevelDomains.Width = Width - 31
+            PARSE.PanelStats.Width = Width - 31
+            PARSE.PanelHeader.Width = Width - 31
+            PARSE.PanelTrackBar.Width = Width - 31
+            PARSE.ProgressBar1.Width = Width - 35
         End If
 
-        ' Same sizes as the band above. 1366 itself falls in the earlier band, so the two never
-        ' both apply.
+        ' The sizes that the band above gives at 1366. 1366 itself falls in the earlier band, so
+        ' the two never both apply.
         If Width > 1366 And Width < 1600 Then
             PARSE.Panel1.Width = 1335
             PARSE.List1.Width = 1331
@@ -477,6 +476,17 @@ Module Module1
 
         End If
 
+    End Function
+
+    ''' <summary>
+    ''' The point size that a FontSize box holds, whole or fractional, such as "12" or "10.5". An
+    ''' empty box, or one that holds no size above 0, gives the default size 10.
+    ''' </summary>
+    Public Function FontSizeOf(Text As String) As Single
+        If IsNumeric(Text) AndAlso CSng(Text) > 0 Then
+            Return CSng(Text)
+        End If
+        Return 10
     End Function
 
 End Module

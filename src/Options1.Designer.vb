@@ -439,7 +439,7 @@ Partial Class Options1
         'CheckBoxEdu
         '
         Me.CheckBoxEdu.AutoSize = True
-        Me.CheckBoxEdu.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DB1DataSet, "Options.ExcludeEdu", True))
+        Me.CheckBoxEdu.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.OptionsBindingSource, "ExcludeEdu", True))
         Me.CheckBoxEdu.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Bold)
         Me.CheckBoxEdu.Location = New System.Drawing.Point(273, 7)
         Me.CheckBoxEdu.Name = "CheckBoxEdu"

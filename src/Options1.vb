@@ -9,14 +9,12 @@ Public Class Options1
 
     End Sub
 
-    ' Mono's Validate does nothing and its EndEdit does not read the controls, so each binding,
-    ' the .EDU box's too, writes its control's value to the row here: what is typed, ticked or
-    ' picked, and what Reset to Defaults and Change Fonts put in the fields.
+    ' Mono's Validate does nothing and its EndEdit does not read the controls, so each binding
+    ' writes its control's value to the row here: what is typed, ticked or picked, and what
+    ' Reset to Defaults and Change Fonts put in the fields.
     Private Sub WriteFieldsToRow()
-        For Each Fields As BindingsCollection In {Me.OptionsBindingSource.CurrencyManager.Bindings, Me.CheckBoxEdu.DataBindings}
-            For Each Field As Binding In Fields
-                Field.WriteValue()
-            Next
+        For Each Field As Binding In Me.OptionsBindingSource.CurrencyManager.Bindings
+            Field.WriteValue()
         Next
     End Sub
 
@@ -79,7 +77,9 @@ Public Class Options1
         Try
             Me.TableAdapterManager.UpdateAll(Me.DB1DataSet)
         Catch ex As Exception
-
+            ' The screen stays open with the changes, so the user can try again or cancel.
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
         Me.Close()
     End Sub

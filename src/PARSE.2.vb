@@ -99,6 +99,8 @@ Partial Public Class PARSE
             "(*.csv)|*.csv|Excel files (*.xlsx)|*.xlsx|All files (*.*)|*.*"
         Dim dr As System.Windows.Forms.DialogResult = OpenFileDialog1.ShowDialog()
         Dim result As String = dr.ToString
+        ' A cancelled dialog keeps the title and the list as they are.
+        If dr = System.Windows.Forms.DialogResult.Cancel Then Exit Sub
 
 
         Current1 = OpenFileDialog1.FileName
@@ -107,7 +109,7 @@ Partial Public Class PARSE
         FileClose(1)
 
 
-        If Microsoft.VisualBasic.Right(Current1, 5) = ".xlsx" Then
+        If UCase(Microsoft.VisualBasic.Right(Current1, 5)) = UCase(".xlsx") Then
 
             Dim xlApp As Object
             Dim xlWorkBook As Object
@@ -136,8 +138,8 @@ Partial Public Class PARSE
         End If
 
 
-        If Microsoft.VisualBasic.Right(Current1, 5) <> ".xlsx" Then
-            If Current1 <> "" And UCase(Current1) <> UCase("ExclList.txt") Then
+        If UCase(Microsoft.VisualBasic.Right(Current1, 5)) <> UCase(".xlsx") Then
+            If Current1 <> "" And UCase(Path.GetFileName(Current1)) <> UCase("ExclList.txt") Then
 
                 FileClose(1)
 

@@ -69,10 +69,9 @@ Partial Public Class PARSE
                     I = I + 1
                 Loop
 
-                ' This extension test is case-sensitive, while the .txt test below upper-cases
-                ' both sides. A file that matches neither test is not read, and the run ends with
-                ' empty lists.
-                If Strings.Right(Current1, 5) = ".xlsx" Then
+                ' This extension test and the .txt test below upper-case both sides. A file that
+                ' matches neither test is not read, and the run ends with empty lists.
+                If Strings.UCase(Strings.Right(Current1, 5)) = Strings.UCase(".xlsx") Then
 
                     Dim x1 As Object
                     Dim xp1 As Object
@@ -146,19 +145,18 @@ Partial Public Class PARSE
                         If IsNumeric(Strings.Right(TextLine1, 1)) Then
                             AddOkW = False
                         End If
-                        ' The block list below runs only for entries shorter than MaxLength. An
-                        ' entry whose length equals MaxLength, or an exempt long entry, skips all
-                        ' of it.
-                        If Strings.Len(TextLine1) < MaxLength Then
+                        ' The block list below runs only for entries up to MaxLength long. An
+                        ' exempt long entry skips all of it.
+                        If Strings.Len(TextLine1) <= MaxLength Then
                             ' Case-insensitive prefix tests: "abuse..." and anything starting with
                             ' "20" are rejected.
                             If Strings.UCase(Strings.Left(TextLine1, 5)) = Strings.UCase("abuse") Or Strings.UCase(Strings.Left(TextLine1, 2)) = Strings.UCase("20") Then
                                 AddOkW = False
                             End If
 
-                            ' String.Contains is case-sensitive, so each pattern catches only the
-                            ' casing written. For example, "google.Com" does not match
-                            ' "google.com".
+                            ' String.Contains is case-sensitive, so a lowercase pattern catches only
+                            ' that casing. A pattern written with capitals, such as "google.Com", is
+                            ' compared upper-cased on both sides and catches any casing.
                             If TextLine1.Contains("@noaa.gov") Or TextLine1.Contains("subscribe") Then
                                 AddOkW = False
                             End If
@@ -167,7 +165,7 @@ Partial Public Class PARSE
                                 AddOkW = False
                             End If
 
-                            If TextLine1.Contains("@bestbuy.com") Or TextLine1.Contains("@CompTIA.org") Then
+                            If TextLine1.Contains("@bestbuy.com") Or Strings.UCase(TextLine1).Contains(Strings.UCase("@CompTIA.org")) Then
                                 AddOkW = False
                             End If
 
@@ -178,40 +176,40 @@ Partial Public Class PARSE
                             If TextLine1.Contains("dictionary.com") Or TextLine1.Contains("@examiner.com") Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("godaddy.com") Or TextLine1.Contains("@HostGator.com") Then
+                            If TextLine1.Contains("godaddy.com") Or Strings.UCase(TextLine1).Contains(Strings.UCase("@HostGator.com")) Then
                                 AddOkW = False
                             End If
                             If TextLine1.Contains("spam") Or TextLine1.Contains("police") Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("sheriff") Or TextLine1.Contains("google.Com") Then
+                            If TextLine1.Contains("sheriff") Or Strings.UCase(TextLine1).Contains(Strings.UCase("google.Com")) Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("kinkos.Com") Or TextLine1.Contains("fedex.Com") Then
+                            If Strings.UCase(TextLine1).Contains(Strings.UCase("kinkos.Com")) Or Strings.UCase(TextLine1).Contains(Strings.UCase("fedex.Com")) Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("@installer.Com") Or TextLine1.Contains("lunarpages.com") Then
+                            If Strings.UCase(TextLine1).Contains(Strings.UCase("@installer.Com")) Or TextLine1.Contains("lunarpages.com") Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("microsoft.Com") Or TextLine1.Contains("@pearson.com") Then
+                            If Strings.UCase(TextLine1).Contains(Strings.UCase("microsoft.Com")) Or TextLine1.Contains("@pearson.com") Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("php.net") Or TextLine1.Contains("rht.Com") Then
+                            If TextLine1.Contains("php.net") Or Strings.UCase(TextLine1).Contains(Strings.UCase("rht.Com")) Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("statefarm.Com") Or TextLine1.Contains("target.Com") Then
+                            If Strings.UCase(TextLine1).Contains(Strings.UCase("statefarm.Com")) Or Strings.UCase(TextLine1).Contains(Strings.UCase("target.Com")) Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("techtarget.com") Or TextLine1.Contains("TheUPSStore.Com") Then
+                            If TextLine1.Contains("techtarget.com") Or Strings.UCase(TextLine1).Contains(Strings.UCase("TheUPSStore.Com")) Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("staples.Com") Or TextLine1.Contains("ups.Com") Then
+                            If Strings.UCase(TextLine1).Contains(Strings.UCase("staples.Com")) Or Strings.UCase(TextLine1).Contains(Strings.UCase("ups.Com")) Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("wallmart.Com") Or TextLine1.Contains("youtube.Com") Then
+                            If Strings.UCase(TextLine1).Contains(Strings.UCase("wallmart.Com")) Or Strings.UCase(TextLine1).Contains(Strings.UCase("youtube.Com")) Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("ventura.org") Or TextLine1.Contains("Zend.Com") Then
+                            If TextLine1.Contains("ventura.org") Or Strings.UCase(TextLine1).Contains(Strings.UCase("Zend.Com")) Then
                                 AddOkW = False
                             End If
 
@@ -424,9 +422,9 @@ Partial Public Class PARSE
                             AddOkW = False
                         End If
 
-                        ' As in the workbook path, the block list runs only for entries shorter
-                        ' than MaxLength.
-                        If Strings.Len(TextLine1) < MaxLength Then
+                        ' As in the workbook path, the block list runs only for entries up to
+                        ' MaxLength long.
+                        If Strings.Len(TextLine1) <= MaxLength Then
                             If Strings.UCase(Strings.Left(TextLine1, 5)) = Strings.UCase("abuse") Or Strings.UCase(Strings.Left(TextLine1, 2)) = Strings.UCase("20") Then
                                 AddOkW = False
                             End If
@@ -439,9 +437,9 @@ Partial Public Class PARSE
                             End If
 
                             ' The casings here differ from the workbook path ("@BestBuy.com"
-                            ' against "@bestbuy.com"), so the two input types reject different
-                            ' spellings.
-                            If TextLine1.Contains("@BestBuy.com") Or TextLine1.Contains("@CompTIA.org") Then
+                            ' against "@bestbuy.com"): this path catches any casing of it, the
+                            ' workbook path only the lowercase one.
+                            If Strings.UCase(TextLine1).Contains(Strings.UCase("@BestBuy.com")) Or Strings.UCase(TextLine1).Contains(Strings.UCase("@CompTIA.org")) Then
                                 AddOkW = False
                             End If
 
@@ -452,40 +450,40 @@ Partial Public Class PARSE
                             If TextLine1.Contains("dictionary.com") Or TextLine1.Contains("@examiner.com") Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("godaddy.com") Or TextLine1.Contains("@HostGator.com") Then
+                            If TextLine1.Contains("godaddy.com") Or Strings.UCase(TextLine1).Contains(Strings.UCase("@HostGator.com")) Then
                                 AddOkW = False
                             End If
                             If TextLine1.Contains("spam") Or TextLine1.Contains("police") Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("sheriff") Or TextLine1.Contains("google.Com") Then
+                            If TextLine1.Contains("sheriff") Or Strings.UCase(TextLine1).Contains(Strings.UCase("google.Com")) Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("kinkos.Com") Or TextLine1.Contains("fedex.Com") Then
+                            If Strings.UCase(TextLine1).Contains(Strings.UCase("kinkos.Com")) Or Strings.UCase(TextLine1).Contains(Strings.UCase("fedex.Com")) Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("@installer.Com") Or TextLine1.Contains("LunarPages.Com") Then
+                            If Strings.UCase(TextLine1).Contains(Strings.UCase("@installer.Com")) Or Strings.UCase(TextLine1).Contains(Strings.UCase("LunarPages.Com")) Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("Microsoft.Com") Or TextLine1.Contains("@pearson.com") Then
+                            If Strings.UCase(TextLine1).Contains(Strings.UCase("Microsoft.Com")) Or TextLine1.Contains("@pearson.com") Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("php.net") Or TextLine1.Contains("rht.Com") Then
+                            If TextLine1.Contains("php.net") Or Strings.UCase(TextLine1).Contains(Strings.UCase("rht.Com")) Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("StateFarm.Com") Or TextLine1.Contains("Target.Com") Then
+                            If Strings.UCase(TextLine1).Contains(Strings.UCase("StateFarm.Com")) Or Strings.UCase(TextLine1).Contains(Strings.UCase("Target.Com")) Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("techtarget.com") Or TextLine1.Contains("TheUPSStore.Com") Then
+                            If TextLine1.Contains("techtarget.com") Or Strings.UCase(TextLine1).Contains(Strings.UCase("TheUPSStore.Com")) Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("Staples.Com") Or TextLine1.Contains("UPS.Com") Then
+                            If Strings.UCase(TextLine1).Contains(Strings.UCase("Staples.Com")) Or Strings.UCase(TextLine1).Contains(Strings.UCase("UPS.Com")) Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("WallMart.Com") Or TextLine1.Contains("YouTube.Com") Then
+                            If Strings.UCase(TextLine1).Contains(Strings.UCase("WallMart.Com")) Or Strings.UCase(TextLine1).Contains(Strings.UCase("YouTube.Com")) Then
                                 AddOkW = False
                             End If
-                            If TextLine1.Contains("ventura.org") Or TextLine1.Contains("Zend.Com") Then
+                            If TextLine1.Contains("ventura.org") Or Strings.UCase(TextLine1).Contains(Strings.UCase("Zend.Com")) Then
                                 AddOkW = False
                             End If
                             ' These adjacency tests ("@.", ".@", ",@", "@@", "..", "@www") appear
@@ -569,20 +567,23 @@ Partial Public Class PARSE
 
                         End If
 
-                        ' In this path these character tests set Flag1 and do not touch AddOkW.
+                        ' As in the workbook path, these characters reject the entry.
                         If TextLine1.Contains("#") Or TextLine1.Contains("$") Or TextLine1.Contains("%") Or TextLine1.Contains("^") Or TextLine1.Contains("*") Or TextLine1.Contains(":") Or TextLine1.Contains(";") Then
-                            Flag1 = True
-                        End If
-                        If TextLine1.Contains("'") Or TextLine1.Contains("{") Or TextLine1.Contains("}") Or TextLine1.Contains("[") Or TextLine1.Contains("]") Or TextLine1.Contains("<") Or TextLine1.Contains(">") Then
-                            Flag1 = True
-                        End If
-                        If TextLine1.Contains("?") Or TextLine1.Contains("/") Or TextLine1.Contains("}") Or TextLine1.Contains(",") Or TextLine1.Contains("?") Then
-                            Flag1 = True
-                        End If
-
-                        If Strings.Mid(TextLine1, CInt(I), 1) = "@" And Strings.Mid(TextLine1, CInt(I + 1), 1) = "." Or Strings.Mid(TextLine1, CInt(I), 1) = "." And Strings.Mid(TextLine1, CInt(I + 1), 1) = "@" Or Strings.Mid(TextLine1, CInt(I), 1) = "@" And Strings.Mid(TextLine1, CInt(I + 1), 1) = "@" Or Strings.Mid(TextLine1, CInt(I), 1) = "." And Strings.Mid(TextLine1, CInt(I + 1), 1) = "." Or Strings.Mid(TextLine1, CInt(I), 5) = Strings.UCase("@www.") Or Strings.Mid(TextLine1, CInt(I), 2) = Strings.UCase(".@") Or Strings.Mid(TextLine1, CInt(I), 2) = Strings.UCase("@.") Then
                             AddOkW = False
                         End If
+                        If TextLine1.Contains("'") Or TextLine1.Contains("{") Or TextLine1.Contains("}") Or TextLine1.Contains("[") Or TextLine1.Contains("]") Or TextLine1.Contains("<") Or TextLine1.Contains(">") Then
+                            AddOkW = False
+                        End If
+                        If TextLine1.Contains("?") Or TextLine1.Contains("/") Or TextLine1.Contains("}") Or TextLine1.Contains(",") Or TextLine1.Contains("?") Then
+                            AddOkW = False
+                        End If
+
+                        ' Each position is tested for an '@' or '.' beside another.
+                        For I = 1 To LineLen
+                            If Strings.Mid(TextLine1, CInt(I), 1) = "@" And Strings.Mid(TextLine1, CInt(I + 1), 1) = "." Or Strings.Mid(TextLine1, CInt(I), 1) = "." And Strings.Mid(TextLine1, CInt(I + 1), 1) = "@" Or Strings.Mid(TextLine1, CInt(I), 1) = "@" And Strings.Mid(TextLine1, CInt(I + 1), 1) = "@" Or Strings.Mid(TextLine1, CInt(I), 1) = "." And Strings.Mid(TextLine1, CInt(I + 1), 1) = "." Or Strings.Mid(TextLine1, CInt(I), 5) = Strings.UCase("@www.") Or Strings.Mid(TextLine1, CInt(I), 2) = Strings.UCase(".@") Or Strings.Mid(TextLine1, CInt(I), 2) = Strings.UCase("@.") Then
+                                AddOkW = False
+                            End If
+                        Next I
 
                         ' More than one '@' rejects the entry, the same rule as in the workbook
                         ' path.

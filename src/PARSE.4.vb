@@ -27,7 +27,7 @@ Partial Public Class PARSE
             PictureBox1.Visible = True
             ' Any name not ending in .csv or .xlsx, including an "All files" choice, is written as
             ' plain text. A cancelled dialog gives an empty name and writes nothing.
-            If (Microsoft.VisualBasic.Right(Current1, 4) <> ".csv" And Microsoft.VisualBasic.Right(Current1, 5) <> ".xlsx") And Current1 <> "" Then
+            If (UCase(Microsoft.VisualBasic.Right(Current1, 4)) <> UCase(".csv") And UCase(Microsoft.VisualBasic.Right(Current1, 5)) <> UCase(".xlsx")) And Current1 <> "" Then
                 If Dlg1.FileName <> "" Then
                     Dim FS
                     Dim MyFile
@@ -47,7 +47,7 @@ Partial Public Class PARSE
 
 
             End If
-            If Microsoft.VisualBasic.Right(Current1, 4) = ".csv" Then
+            If UCase(Microsoft.VisualBasic.Right(Current1, 4)) = UCase(".csv") Then
                 If Dlg1.FileName <> "" Then
                     Dim FS
                     Dim MyFile
@@ -65,7 +65,7 @@ Partial Public Class PARSE
 
 
             End If
-            If Microsoft.VisualBasic.Right(Current1, 5) = ".xlsx" Then
+            If UCase(Microsoft.VisualBasic.Right(Current1, 5)) = UCase(".xlsx") Then
                 Dim xlApp As Excel.Application
                 Dim xlWorkBook As Excel.Workbook
 

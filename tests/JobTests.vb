@@ -29,11 +29,11 @@ Module JobTests
     End Sub
 
     Public Sub Correct_TextFile_KeepsRejectsAndShowsTheExclusionList()
-        Correct("kept@site.com", "no-at-sign.site.com", "list-owner@mailinglist.net")
+        Correct("kept@site.com", "no-at-sign.site.com", "list-owner@mailinglist.net", "hash#tag@site.com")
         Expect("kept@site.com", Items(MainScreen.List1), "corrected list")
-        Expect("no-at-sign.site.com|list-owner@mailinglist.net", Items(MainScreen.List3), "rejects")
+        Expect("no-at-sign.site.com|list-owner@mailinglist.net|hash#tag@site.com", Items(MainScreen.List3), "rejects")
         Expect(String.Join("|", File.ReadAllLines(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "EXCLLIST.TXT"))), Items(MainScreen.List2), "exclusion list")
-        Expect("2", MainScreen.REJECTS.Text, "reject count")
+        Expect("3", MainScreen.REJECTS.Text, "reject count")
         Expect("3", MainScreen.EXCLUDE.Text, "exclusion count")
         Expect("1", MainScreen.CORRECTED.Text, "corrected count")
     End Sub

@@ -26,9 +26,12 @@ Module RuleTests
         End Try
     End Sub
 
-    Public Sub BlockPatterns_MatchOnlyTheirOwnCase()
-        Correct("joe@google.Com", "joe@google.com", "joe@BestBuy.com", "joe@bestbuy.com")
-        ExpectSorted("joe@google.com|joe@bestbuy.com", "joe@google.Com|joe@BestBuy.com")
+    Public Sub BlockPatterns_WrittenWithCapitals_CatchEveryCase()
+        Correct("joe@google.Com", "joe@google.com", "joe@BestBuy.com", "joe@bestbuy.com", "joe@site.com")
+        ExpectSorted("joe@site.com", "joe@google.Com|joe@google.com|joe@BestBuy.com|joe@bestbuy.com")
+        Open(Workbook("blocked.xlsx", "Addresses", "joe@google.com", "ann@site.com"))
+        MainScreen.Button6.PerformClick()
+        ExpectSorted("ann@site.com", "joe@google.com")
     End Sub
 
     Public Sub LeadingCharacters_DigitsBut1And2_DotAndAtSign_AreRejected()
@@ -70,6 +73,32 @@ Module RuleTests
         MainScreen.Button8.PerformClick()
         Expect("You must first select a file before you can correct a file.", MessageOf(AddressOf MainScreen.Button6.PerformClick), "Correct")
         Expect("You must first select a file before you can save the file.", MessageOf(AddressOf MainScreen.Button7.PerformClick), "Save")
+    End Sub
+
+    Public Sub FontSize_FractionalOrEmpty_StillOpensEveryScreen()
+        For Each Size As String In {"10.5", ""}
+            Dim Expected As Single = If(Size = "", 10, 10.5)
+            StoredOptionsAfter(
+                Sub()
+                    MainScreen.Button9.PerformClick()
+                    OptionsScreen.FontSizeTextBox.Text = Size
+                    MessageOf(Sub() Click(OptionsScreen.ButtonSave))
+                    MainScreen.Button9.PerformClick()
+                    Expect(Expected, OptionsScreen.Button1.Font.Size, "options screen's size for <" & Size & ">")
+                    OptionsScreen.ButtonCancel.PerformClick()
+                    MainScreen.ButtonOpen.PerformClick()
+                    Expect(Expected, Global.ElveZo.HELPParse1.DefInstance.Button1.Font.Size, "help screen's size for <" & Size & ">")
+                    Press(Named(Global.ElveZo.HELPParse1.DefInstance, "ButtonBack"))
+                End Sub)
+            Try
+                MainScreen.FontSizeTextBox.Text = Size
+                Global.ElveZo.Module1.ChangeParseFontsAndColors()
+                Expect(Expected, MainScreen.List1.Font.Size, "main screen's size for <" & Size & ">")
+            Finally
+                MainScreen.FontSizeTextBox.Text = "10"
+                Global.ElveZo.Module1.ChangeParseFontsAndColors()
+            End Try
+        Next
     End Sub
 
     Public Sub FontStyle_OnlyBoldRegularAndItalicApply()

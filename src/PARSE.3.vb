@@ -578,16 +578,13 @@ Partial Public Class PARSE
                             AddOkW = False
                         End If
 
-                        ' Each position is tested for an '@' or '.' beside another.
-                        For I = 1 To LineLen
-                            If Strings.Mid(TextLine1, CInt(I), 1) = "@" And Strings.Mid(TextLine1, CInt(I + 1), 1) = "." Or Strings.Mid(TextLine1, CInt(I), 1) = "." And Strings.Mid(TextLine1, CInt(I + 1), 1) = "@" Or Strings.Mid(TextLine1, CInt(I), 1) = "@" And Strings.Mid(TextLine1, CInt(I + 1), 1) = "@" Or Strings.Mid(TextLine1, CInt(I), 1) = "." And Strings.Mid(TextLine1, CInt(I + 1), 1) = "." Or Strings.Mid(TextLine1, CInt(I), 5) = Strings.UCase("@www.") Or Strings.Mid(TextLine1, CInt(I), 2) = Strings.UCase(".@") Or Strings.Mid(TextLine1, CInt(I), 2) = Strings.UCase("@.") Then
-                                AddOkW = False
-                            End If
-                        Next I
-
                         ' More than one '@' rejects the entry, the same rule as in the workbook
                         ' path.
                         For I = 1 To LineLen
+                            ' So does an '@' or '.' beside another.
+                            If Strings.Mid(TextLine1, CInt(I), 1) = "@" And Strings.Mid(TextLine1, CInt(I + 1), 1) = "." Or Strings.Mid(TextLine1, CInt(I), 1) = "." And Strings.Mid(TextLine1, CInt(I + 1), 1) = "@" Or Strings.Mid(TextLine1, CInt(I), 1) = "@" And Strings.Mid(TextLine1, CInt(I + 1), 1) = "@" Or Strings.Mid(TextLine1, CInt(I), 1) = "." And Strings.Mid(TextLine1, CInt(I + 1), 1) = "." Or Strings.Mid(TextLine1, CInt(I), 5) = Strings.UCase("@www.") Or Strings.Mid(TextLine1, CInt(I), 2) = Strings.UCase(".@") Or Strings.Mid(TextLine1, CInt(I), 2) = Strings.UCase("@.") Then
+                                AddOkW = False
+                            End If
 
                             If Strings.Mid(TextLine1, CInt(I), 1) = "@" Then
                                 AmpCount = AmpCount + 1

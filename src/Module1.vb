@@ -27,7 +27,7 @@ Module Module1
             PARSE.FontSizeLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
             PARSE.FontColorLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
             PARSE.BackColorLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
-            PARSE.Button1.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
+            PARSE.ButtonEditExclusionList.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
 
             PARSE.List1.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
             PARSE.List2.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
@@ -78,7 +78,7 @@ Module Module1
             PARSE.FontSizeLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
             PARSE.FontColorLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
             PARSE.BackColorLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
-            PARSE.Button1.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
+            PARSE.ButtonEditExclusionList.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
 
             PARSE.List1.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
             PARSE.List2.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
@@ -127,7 +127,7 @@ Module Module1
             PARSE.FontSizeLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
             PARSE.FontColorLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
             PARSE.BackColorLabel.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
-            PARSE.Button1.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
+            PARSE.ButtonEditExclusionList.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
 
             PARSE.List1.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
             PARSE.List2.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)

@@ -11,7 +11,7 @@ Partial Public Class PARSE
     ''' until the entry has been placed, so the order of the rules does not matter. Kept entries go
     ''' to List1, rejected ones to List3, and the lines of the exclusion file to List2.
     ''' </summary>
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+    Private Sub ButtonCorrect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCorrect.Click
 
         ' List1 holds the entries shown before cleaning and later the kept entries, so an empty
         ' List1 is what stops a run.

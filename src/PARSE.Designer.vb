@@ -1,8 +1,8 @@
 Partial Class PARSE
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Public WithEvents PictureBox2 As PictureBox
+    Friend WithEvents ButtonEditExclusionList As System.Windows.Forms.Button
+    Public WithEvents PictureBoxSaveRejects As PictureBox
     Friend WithEvents OpenFileDialog1 As OpenFileDialog
     Friend WithEvents PanelExcludeTopLevelDomains As Panel
     Friend WithEvents TrackBar1 As TrackBar
@@ -19,11 +19,11 @@ Partial Class PARSE
     Friend WithEvents ProgressBar1 As ProgressBar
     Friend WithEvents Label8 As Label
     Friend WithEvents CheckBoxInternational As CheckBox
-    Friend WithEvents Button5 As Button
-    Friend WithEvents Button6 As Button
-    Friend WithEvents Button7 As Button
-    Friend WithEvents Button8 As Button
-    Friend WithEvents Button9 As Button
+    Friend WithEvents ButtonOpen As Button
+    Friend WithEvents ButtonCorrect As Button
+    Friend WithEvents ButtonSave As Button
+    Friend WithEvents ButtonClear As Button
+    Friend WithEvents ButtonOptions As Button
     Friend WithEvents Label11 As Label
 
     Friend WithEvents DB1DataSet As ElveZo.DB1DataSet
@@ -55,7 +55,7 @@ Partial Class PARSE
     Friend WithEvents FontStyleLabel As Label
     Friend WithEvents FontSizeLabel As Label
     Friend WithEvents FontNameLabel As Label
-    Friend WithEvents Button2 As Button
+    Friend WithEvents ButtonRemoveDuplicates As Button
     Friend WithEvents CheckBoxRemoveDuplicates As CheckBox
-    Friend WithEvents ButtonOpen As Button
+    Friend WithEvents ButtonHelp As Button
 End Class

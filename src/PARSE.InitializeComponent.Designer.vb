@@ -23,7 +23,7 @@ Partial Class PARSE
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.ButtonEditExclusionList = New System.Windows.Forms.Button()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.PanelExcludeTopLevelDomains = New System.Windows.Forms.Panel()
         Me.CheckBoxRemoveDuplicates = New System.Windows.Forms.CheckBox()
@@ -36,12 +36,12 @@ Partial Class PARSE
         Me.CheckBoxEdu = New System.Windows.Forms.CheckBox()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.PanelHeader = New System.Windows.Forms.Panel()
+        Me.ButtonHelp = New System.Windows.Forms.Button()
+        Me.ButtonOptions = New System.Windows.Forms.Button()
+        Me.ButtonClear = New System.Windows.Forms.Button()
+        Me.ButtonSave = New System.Windows.Forms.Button()
+        Me.ButtonCorrect = New System.Windows.Forms.Button()
         Me.ButtonOpen = New System.Windows.Forms.Button()
-        Me.Button9 = New System.Windows.Forms.Button()
-        Me.Button8 = New System.Windows.Forms.Button()
-        Me.Button7 = New System.Windows.Forms.Button()
-        Me.Button6 = New System.Windows.Forms.Button()
-        Me.Button5 = New System.Windows.Forms.Button()
         Me.ProgressBar1 = New System.Windows.Forms.ProgressBar()
         Me.PanelTrackBar = New System.Windows.Forms.Panel()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
@@ -49,11 +49,11 @@ Partial Class PARSE
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
-        Me.PictureBox2 = New System.Windows.Forms.PictureBox()
+        Me.PictureBoxSaveRejects = New System.Windows.Forms.PictureBox()
         Me.PanelStats = New System.Windows.Forms.Panel()
         Me.ExecutionTimeLabel = New System.Windows.Forms.Label()
         Me.ExecutionTimeCounterLabel = New System.Windows.Forms.Label()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.ButtonRemoveDuplicates = New System.Windows.Forms.Button()
         Me.OptionsBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
@@ -89,7 +89,7 @@ Partial Class PARSE
         Me.PanelTrackBar.SuspendLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel1.SuspendLayout()
-        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBoxSaveRejects, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.PanelStats.SuspendLayout()
         CType(Me.OptionsBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.OptionsBindingNavigator.SuspendLayout()
@@ -275,17 +275,17 @@ Partial Class PARSE
         Me.Label1.TabIndex = 3
         Me.Label1.Text = " Initial List - > Corrected List"
         '
-        'Button1
+        'ButtonEditExclusionList
         '
-        Me.Button1.BackColor = System.Drawing.Color.MidnightBlue
-        Me.Button1.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.ForeColor = System.Drawing.Color.White
-        Me.Button1.Location = New System.Drawing.Point(3, 199)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(196, 25)
-        Me.Button1.TabIndex = 23
-        Me.Button1.Text = "Edit Exclusion List"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.ButtonEditExclusionList.BackColor = System.Drawing.Color.MidnightBlue
+        Me.ButtonEditExclusionList.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ButtonEditExclusionList.ForeColor = System.Drawing.Color.White
+        Me.ButtonEditExclusionList.Location = New System.Drawing.Point(3, 199)
+        Me.ButtonEditExclusionList.Name = "ButtonEditExclusionList"
+        Me.ButtonEditExclusionList.Size = New System.Drawing.Size(196, 25)
+        Me.ButtonEditExclusionList.TabIndex = 23
+        Me.ButtonEditExclusionList.Text = "Edit Exclusion List"
+        Me.ButtonEditExclusionList.UseVisualStyleBackColor = False
         '
         'OpenFileDialog1
         '
@@ -403,81 +403,81 @@ Partial Class PARSE
         '
         Me.PanelHeader.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.PanelHeader.BackColor = System.Drawing.Color.DarkSeaGreen
+        Me.PanelHeader.Controls.Add(Me.ButtonHelp)
+        Me.PanelHeader.Controls.Add(Me.ButtonOptions)
+        Me.PanelHeader.Controls.Add(Me.ButtonClear)
+        Me.PanelHeader.Controls.Add(Me.ButtonSave)
+        Me.PanelHeader.Controls.Add(Me.ButtonCorrect)
         Me.PanelHeader.Controls.Add(Me.ButtonOpen)
-        Me.PanelHeader.Controls.Add(Me.Button9)
-        Me.PanelHeader.Controls.Add(Me.Button8)
-        Me.PanelHeader.Controls.Add(Me.Button7)
-        Me.PanelHeader.Controls.Add(Me.Button6)
-        Me.PanelHeader.Controls.Add(Me.Button5)
         Me.PanelHeader.Location = New System.Drawing.Point(8, 2)
         Me.PanelHeader.Name = "PanelHeader"
         Me.PanelHeader.Size = New System.Drawing.Size(1069, 94)
         Me.PanelHeader.TabIndex = 30
         '
+        'ButtonHelp
+        '
+        Me.ButtonHelp.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.ButtonHelp.Image = CType(resources.GetObject("ButtonHelp.Image"), System.Drawing.Image)
+        Me.ButtonHelp.Location = New System.Drawing.Point(861, 0)
+        Me.ButtonHelp.Name = "ButtonHelp"
+        Me.ButtonHelp.Size = New System.Drawing.Size(171, 91)
+        Me.ButtonHelp.TabIndex = 34
+        Me.ButtonHelp.UseVisualStyleBackColor = True
+        '
+        'ButtonOptions
+        '
+        Me.ButtonOptions.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.ButtonOptions.BackColor = System.Drawing.Color.Beige
+        Me.ButtonOptions.Image = CType(resources.GetObject("ButtonOptions.Image"), System.Drawing.Image)
+        Me.ButtonOptions.Location = New System.Drawing.Point(690, 0)
+        Me.ButtonOptions.Name = "ButtonOptions"
+        Me.ButtonOptions.Size = New System.Drawing.Size(171, 91)
+        Me.ButtonOptions.TabIndex = 33
+        Me.ButtonOptions.UseVisualStyleBackColor = False
+        '
+        'ButtonClear
+        '
+        Me.ButtonClear.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.ButtonClear.BackColor = System.Drawing.Color.Beige
+        Me.ButtonClear.Image = CType(resources.GetObject("ButtonClear.Image"), System.Drawing.Image)
+        Me.ButtonClear.Location = New System.Drawing.Point(519, 0)
+        Me.ButtonClear.Name = "ButtonClear"
+        Me.ButtonClear.Size = New System.Drawing.Size(171, 91)
+        Me.ButtonClear.TabIndex = 32
+        Me.ButtonClear.UseVisualStyleBackColor = False
+        '
+        'ButtonSave
+        '
+        Me.ButtonSave.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.ButtonSave.BackColor = System.Drawing.Color.Beige
+        Me.ButtonSave.Image = CType(resources.GetObject("ButtonSave.Image"), System.Drawing.Image)
+        Me.ButtonSave.Location = New System.Drawing.Point(348, 0)
+        Me.ButtonSave.Name = "ButtonSave"
+        Me.ButtonSave.Size = New System.Drawing.Size(171, 91)
+        Me.ButtonSave.TabIndex = 31
+        Me.ButtonSave.UseVisualStyleBackColor = False
+        '
+        'ButtonCorrect
+        '
+        Me.ButtonCorrect.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.ButtonCorrect.BackColor = System.Drawing.Color.Beige
+        Me.ButtonCorrect.Image = CType(resources.GetObject("ButtonCorrect.Image"), System.Drawing.Image)
+        Me.ButtonCorrect.Location = New System.Drawing.Point(177, 0)
+        Me.ButtonCorrect.Name = "ButtonCorrect"
+        Me.ButtonCorrect.Size = New System.Drawing.Size(171, 92)
+        Me.ButtonCorrect.TabIndex = 30
+        Me.ButtonCorrect.UseVisualStyleBackColor = False
+        '
         'ButtonOpen
         '
         Me.ButtonOpen.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.ButtonOpen.BackColor = System.Drawing.Color.Beige
         Me.ButtonOpen.Image = CType(resources.GetObject("ButtonOpen.Image"), System.Drawing.Image)
-        Me.ButtonOpen.Location = New System.Drawing.Point(861, 0)
+        Me.ButtonOpen.Location = New System.Drawing.Point(2, 0)
         Me.ButtonOpen.Name = "ButtonOpen"
-        Me.ButtonOpen.Size = New System.Drawing.Size(171, 91)
-        Me.ButtonOpen.TabIndex = 34
-        Me.ButtonOpen.UseVisualStyleBackColor = True
-        '
-        'Button9
-        '
-        Me.Button9.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.Button9.BackColor = System.Drawing.Color.Beige
-        Me.Button9.Image = CType(resources.GetObject("Button9.Image"), System.Drawing.Image)
-        Me.Button9.Location = New System.Drawing.Point(690, 0)
-        Me.Button9.Name = "Button9"
-        Me.Button9.Size = New System.Drawing.Size(171, 91)
-        Me.Button9.TabIndex = 33
-        Me.Button9.UseVisualStyleBackColor = False
-        '
-        'Button8
-        '
-        Me.Button8.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.Button8.BackColor = System.Drawing.Color.Beige
-        Me.Button8.Image = CType(resources.GetObject("Button8.Image"), System.Drawing.Image)
-        Me.Button8.Location = New System.Drawing.Point(519, 0)
-        Me.Button8.Name = "Button8"
-        Me.Button8.Size = New System.Drawing.Size(171, 91)
-        Me.Button8.TabIndex = 32
-        Me.Button8.UseVisualStyleBackColor = False
-        '
-        'Button7
-        '
-        Me.Button7.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.Button7.BackColor = System.Drawing.Color.Beige
-        Me.Button7.Image = CType(resources.GetObject("Button7.Image"), System.Drawing.Image)
-        Me.Button7.Location = New System.Drawing.Point(348, 0)
-        Me.Button7.Name = "Button7"
-        Me.Button7.Size = New System.Drawing.Size(171, 91)
-        Me.Button7.TabIndex = 31
-        Me.Button7.UseVisualStyleBackColor = False
-        '
-        'Button6
-        '
-        Me.Button6.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.Button6.BackColor = System.Drawing.Color.Beige
-        Me.Button6.Image = CType(resources.GetObject("Button6.Image"), System.Drawing.Image)
-        Me.Button6.Location = New System.Drawing.Point(177, 0)
-        Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(171, 92)
-        Me.Button6.TabIndex = 30
-        Me.Button6.UseVisualStyleBackColor = False
-        '
-        'Button5
-        '
-        Me.Button5.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.Button5.BackColor = System.Drawing.Color.Beige
-        Me.Button5.Image = CType(resources.GetObject("Button5.Image"), System.Drawing.Image)
-        Me.Button5.Location = New System.Drawing.Point(2, 0)
-        Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(175, 94)
-        Me.Button5.TabIndex = 29
-        Me.Button5.UseVisualStyleBackColor = False
+        Me.ButtonOpen.Size = New System.Drawing.Size(175, 94)
+        Me.ButtonOpen.TabIndex = 29
+        Me.ButtonOpen.UseVisualStyleBackColor = False
         '
         'ProgressBar1
         '
@@ -532,9 +532,9 @@ Partial Class PARSE
         Me.Panel1.Controls.Add(Me.Label3)
         Me.Panel1.Controls.Add(Me.EXCLUDE)
         Me.Panel1.Controls.Add(Me.List1)
-        Me.Panel1.Controls.Add(Me.PictureBox2)
+        Me.Panel1.Controls.Add(Me.PictureBoxSaveRejects)
         Me.Panel1.Controls.Add(Me.List2)
-        Me.Panel1.Controls.Add(Me.Button1)
+        Me.Panel1.Controls.Add(Me.ButtonEditExclusionList)
         Me.Panel1.Controls.Add(Me.List3)
         Me.Panel1.Location = New System.Drawing.Point(8, 142)
         Me.Panel1.Name = "Panel1"
@@ -562,20 +562,20 @@ Partial Class PARSE
         Me.Label8.TabIndex = 25
         Me.Label8.Text = "Save Rejects"
         '
-        'PictureBox2
+        'PictureBoxSaveRejects
         '
-        Me.PictureBox2.BackColor = System.Drawing.SystemColors.Desktop
-        Me.PictureBox2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PictureBox2.Cursor = System.Windows.Forms.Cursors.Default
-        Me.PictureBox2.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PictureBox2.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.PictureBox2.Image = CType(resources.GetObject("PictureBox2.Image"), System.Drawing.Image)
-        Me.PictureBox2.Location = New System.Drawing.Point(3, 373)
-        Me.PictureBox2.Name = "PictureBox2"
-        Me.PictureBox2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.PictureBox2.Size = New System.Drawing.Size(41, 41)
-        Me.PictureBox2.TabIndex = 24
-        Me.PictureBox2.TabStop = False
+        Me.PictureBoxSaveRejects.BackColor = System.Drawing.SystemColors.Desktop
+        Me.PictureBoxSaveRejects.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.PictureBoxSaveRejects.Cursor = System.Windows.Forms.Cursors.Default
+        Me.PictureBoxSaveRejects.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PictureBoxSaveRejects.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.PictureBoxSaveRejects.Image = CType(resources.GetObject("PictureBoxSaveRejects.Image"), System.Drawing.Image)
+        Me.PictureBoxSaveRejects.Location = New System.Drawing.Point(3, 373)
+        Me.PictureBoxSaveRejects.Name = "PictureBoxSaveRejects"
+        Me.PictureBoxSaveRejects.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.PictureBoxSaveRejects.Size = New System.Drawing.Size(41, 41)
+        Me.PictureBoxSaveRejects.TabIndex = 24
+        Me.PictureBoxSaveRejects.TabStop = False
         '
         'PanelStats
         '
@@ -621,18 +621,18 @@ Partial Class PARSE
         Me.ExecutionTimeCounterLabel.TabIndex = 20
         Me.ExecutionTimeCounterLabel.Visible = False
         '
-        'Button2
+        'ButtonRemoveDuplicates
         '
-        Me.Button2.BackColor = System.Drawing.Color.MidnightBlue
-        Me.Button2.Font = New System.Drawing.Font("Arial", 10.0!)
-        Me.Button2.ForeColor = System.Drawing.Color.White
-        Me.Button2.Location = New System.Drawing.Point(1103, 331)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(166, 25)
-        Me.Button2.TabIndex = 15
-        Me.Button2.Text = "Remove Duplicates"
-        Me.Button2.UseVisualStyleBackColor = False
-        Me.Button2.Visible = False
+        Me.ButtonRemoveDuplicates.BackColor = System.Drawing.Color.MidnightBlue
+        Me.ButtonRemoveDuplicates.Font = New System.Drawing.Font("Arial", 10.0!)
+        Me.ButtonRemoveDuplicates.ForeColor = System.Drawing.Color.White
+        Me.ButtonRemoveDuplicates.Location = New System.Drawing.Point(1103, 331)
+        Me.ButtonRemoveDuplicates.Name = "ButtonRemoveDuplicates"
+        Me.ButtonRemoveDuplicates.Size = New System.Drawing.Size(166, 25)
+        Me.ButtonRemoveDuplicates.TabIndex = 15
+        Me.ButtonRemoveDuplicates.Text = "Remove Duplicates"
+        Me.ButtonRemoveDuplicates.UseVisualStyleBackColor = False
+        Me.ButtonRemoveDuplicates.Visible = False
         '
         'OptionsBindingNavigator
         '
@@ -875,7 +875,7 @@ Partial Class PARSE
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.Color.Beige
         Me.ClientSize = New System.Drawing.Size(1354, 809)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.ButtonRemoveDuplicates)
         Me.Controls.Add(Me.OptionsBindingNavigator)
         Me.Controls.Add(Me.PanelStats)
         Me.Controls.Add(Me.Panel1)
@@ -913,7 +913,7 @@ Partial Class PARSE
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()
-        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBoxSaveRejects, System.ComponentModel.ISupportInitialize).EndInit()
         Me.PanelStats.ResumeLayout(False)
         CType(Me.OptionsBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
         Me.OptionsBindingNavigator.ResumeLayout(False)

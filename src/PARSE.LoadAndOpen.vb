@@ -29,7 +29,7 @@ Partial Public Class PARSE
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub ButtonRemoveDuplicates_Click(sender As Object, e As EventArgs) Handles ButtonRemoveDuplicates.Click
         RemoveDuplicates()
     End Sub
 
@@ -38,7 +38,7 @@ Partial Public Class PARSE
         ScreenResolution()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub ButtonEditExclusionList_Click(sender As Object, e As EventArgs) Handles ButtonEditExclusionList.Click
         Dim varReturn As Integer = Shell("Notepad.EXE   C:\Program Files\SylaVan.Biz\Correct Email 8\ExclList.Txt", AppWinStyle.NormalFocus)
 
     End Sub
@@ -57,7 +57,7 @@ Partial Public Class PARSE
         ChangeParseFontsAndColors()
 
     End Sub
-    Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
+    Private Sub PictureBoxSaveRejects_Click(sender As Object, e As EventArgs) Handles PictureBoxSaveRejects.Click
 
 
         Dim fd As SaveFileDialog = New SaveFileDialog
@@ -93,7 +93,7 @@ Partial Public Class PARSE
 
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+    Private Sub ButtonOpen_Click(sender As Object, e As EventArgs) Handles ButtonOpen.Click
 
         OpenFileDialog1.Filter = "txt files (*.txt)|*.txt|Comma delimited " &
             "(*.csv)|*.csv|Excel files (*.xlsx)|*.xlsx|All files (*.*)|*.*"

@@ -6,7 +6,7 @@ Partial Public Class PARSE
     ''' <summary>
     ''' Saves List1 in a format chosen by the file name's extension, one address per line or row.
     ''' </summary>
-    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+    Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
         Dim Dlg1 As New SaveFileDialog()
         FileClose(1)
         ' An empty list only shows this message; the Count > 0 check below then skips the save.
@@ -87,7 +87,7 @@ Partial Public Class PARSE
         End If
     End Sub
 
-    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+    Private Sub ButtonClear_Click(sender As Object, e As EventArgs) Handles ButtonClear.Click
         REJECTS.Text = 0
         EXCLUDE.Text = 0
         INIT.Text = 0
@@ -102,11 +102,11 @@ Partial Public Class PARSE
         FileClose(2) ' Close file.
     End Sub
 
-    Private Sub ButtonOpen_Click(sender As Object, e As EventArgs) Handles ButtonOpen.Click
+    Private Sub ButtonHelp_Click(sender As Object, e As EventArgs) Handles ButtonHelp.Click
         HELPParse1.DefInstance.Show()
     End Sub
 
-    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+    Private Sub ButtonOptions_Click(sender As Object, e As EventArgs) Handles ButtonOptions.Click
         Options1.Show()
     End Sub
 

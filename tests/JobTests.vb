@@ -40,7 +40,7 @@ Module JobTests
 
     Public Sub Correct_Workbook_ReadsFromRowTwo()
         Open(Workbook("correct.xlsx", "Addresses", "kept@book.com", "no-at-sign.book.com"))
-        MainScreen.Button6.PerformClick()
+        MainScreen.ButtonCorrect.PerformClick()
         Expect("kept@book.com", Items(MainScreen.List1), "corrected list")
         Expect("no-at-sign.book.com", Items(MainScreen.List3), "rejects")
     End Sub
@@ -48,9 +48,9 @@ Module JobTests
     Public Sub Save_WritesTextCsvAndWorkbook()
         Correct("first@save.com", "second@save.com")
         Dim Text As String = NewFile("saved.txt"), Csv As String = NewFile("saved.csv"), Book As String = NewFile("saved.xlsx")
-        ChoosingFile(Text, AddressOf MainScreen.Button7.PerformClick)
-        ChoosingFile(Csv, AddressOf MainScreen.Button7.PerformClick)
-        ChoosingFile(Book, AddressOf MainScreen.Button7.PerformClick)
+        ChoosingFile(Text, AddressOf MainScreen.ButtonSave.PerformClick)
+        ChoosingFile(Csv, AddressOf MainScreen.ButtonSave.PerformClick)
+        ChoosingFile(Book, AddressOf MainScreen.ButtonSave.PerformClick)
         Expect("first@save.com|second@save.com", String.Join("|", File.ReadAllLines(Text)), ".txt")
         Expect("first@save.com,|second@save.com,", String.Join("|", File.ReadAllLines(Csv)), ".csv")
         Expect("first@save.com|second@save.com", ColumnA(Book), ".xlsx")
@@ -59,19 +59,19 @@ Module JobTests
     Public Sub SaveRejects_WritesTheRejectList()
         Correct("kept@site.com", "rejected", "also rejected")
         Dim Rejects As String = NewFile("rejects.txt")
-        ChoosingFile(Rejects, Sub() Press(MainScreen.PictureBox2))
+        ChoosingFile(Rejects, Sub() Press(MainScreen.PictureBoxSaveRejects))
         Expect("rejected|also rejected", String.Join("|", File.ReadAllLines(Rejects)), "saved rejects")
     End Sub
 
     Public Sub Clear_EmptiesTheListsAndCounts()
         Correct("kept@site.com", "rejected")
-        MainScreen.Button8.PerformClick()
+        MainScreen.ButtonClear.PerformClick()
         Expect(0, MainScreen.List1.Items.Count + MainScreen.List2.Items.Count + MainScreen.List3.Items.Count, "items left")
         Expect("0|0|0|0", String.Join("|", MainScreen.INIT.Text, MainScreen.REJECTS.Text, MainScreen.CORRECTED.Text, MainScreen.EXCLUDE.Text), "counts")
     End Sub
 
     Public Sub EditExclusionList_RunsNotepadWithTheListPath()
-        MainScreen.Button1.PerformClick()
+        MainScreen.ButtonEditExclusionList.PerformClick()
         Dim Asked As String = Nothing
         WaitFor(Function()
                     Asked = NotepadCommandLine()
@@ -104,7 +104,7 @@ Module JobTests
     Public Sub Options_SaveStoresTheRowInTheDataFile()
         Dim Stored = StoredOptionsAfter(
             Sub()
-                MainScreen.Button9.PerformClick()
+                MainScreen.ButtonOptions.PerformClick()
                 ' Change Fonts puts the chosen name in the field this way.
                 OptionsScreen.FontNameTextBox.Text = "Arial"
                 OptionsScreen.CheckBoxEdu.Focus()
@@ -123,7 +123,7 @@ Module JobTests
     Public Sub Options_NavigatorSaveDataStoresTheRow()
         Dim Stored = StoredOptionsAfter(
             Sub()
-                MainScreen.Button9.PerformClick()
+                MainScreen.ButtonOptions.PerformClick()
                 Try
                     OptionsScreen.FontSizeTextBox.Text = "12"
                     OptionsScreen.CheckBoxGov.Checked = True
@@ -137,7 +137,7 @@ Module JobTests
     End Sub
 
     Public Sub Options_ResetToDefaults()
-        MainScreen.Button9.PerformClick()
+        MainScreen.ButtonOptions.PerformClick()
         OptionsScreen.FontNameTextBox.Text = "Arial"
         Press(Named(OptionsScreen, "ResetToDefaultButton"))
         Expect("Calibri|10|Black|SteelBlue", String.Join("|", OptionsScreen.FontNameTextBox.Text, OptionsScreen.FontSizeTextBox.Text, OptionsScreen.FontColorTextBox.Text, OptionsScreen.ComboBox1.Text), "defaults")
@@ -146,7 +146,7 @@ Module JobTests
     End Sub
 
     Public Sub Help_LoadsWithTheOptionsRow()
-        MainScreen.ButtonOpen.PerformClick()
+        MainScreen.ButtonHelp.PerformClick()
         Dim Help = Global.ElveZo.HELPParse1.DefInstance
         Expect(Color.SteelBlue.ToArgb(), Help.BackColor.ToArgb(), "back colour")
         Expect(New Font("Calibri", 10, FontStyle.Bold), Help.Button1.Font, "button font")

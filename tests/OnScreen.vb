@@ -131,13 +131,13 @@ Module OnScreen
 
     ''' <summary>Clear, then Open on FileName.</summary>
     Public Sub Open(FileName As String)
-        MainScreen.Button8.PerformClick()
-        ChoosingFile(FileName, AddressOf MainScreen.Button5.PerformClick)
+        MainScreen.ButtonClear.PerformClick()
+        ChoosingFile(FileName, AddressOf MainScreen.ButtonOpen.PerformClick)
     End Sub
 
     ''' <summary>Clear, Open on a new text file of Lines, then Correct.</summary>
     Public Sub Correct(ParamArray Lines() As String)
         Open(TextFile("list.txt", Lines))
-        MainScreen.Button6.PerformClick()
+        MainScreen.ButtonCorrect.PerformClick()
     End Sub
 End Module

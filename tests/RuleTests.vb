@@ -30,7 +30,7 @@ Module RuleTests
         Correct("joe@google.Com", "joe@google.com", "joe@BestBuy.com", "joe@bestbuy.com", "joe@site.com")
         ExpectSorted("joe@site.com", "joe@google.Com|joe@google.com|joe@BestBuy.com|joe@bestbuy.com")
         Open(Workbook("blocked.xlsx", "Addresses", "joe@google.com", "ann@site.com"))
-        MainScreen.Button6.PerformClick()
+        MainScreen.ButtonCorrect.PerformClick()
         ExpectSorted("ann@site.com", "joe@google.com")
     End Sub
 
@@ -70,9 +70,9 @@ Module RuleTests
     End Sub
 
     Public Sub EmptyList_CorrectAndSaveAskForAFile()
-        MainScreen.Button8.PerformClick()
-        Expect("You must first select a file before you can correct a file.", MessageOf(AddressOf MainScreen.Button6.PerformClick), "Correct")
-        Expect("You must first select a file before you can save the file.", MessageOf(AddressOf MainScreen.Button7.PerformClick), "Save")
+        MainScreen.ButtonClear.PerformClick()
+        Expect("You must first select a file before you can correct a file.", MessageOf(AddressOf MainScreen.ButtonCorrect.PerformClick), "Correct")
+        Expect("You must first select a file before you can save the file.", MessageOf(AddressOf MainScreen.ButtonSave.PerformClick), "Save")
     End Sub
 
     Public Sub FontSize_FractionalOrEmpty_StillOpensEveryScreen()
@@ -80,13 +80,13 @@ Module RuleTests
             Dim Expected As Single = If(Size = "", 10, 10.5)
             StoredOptionsAfter(
                 Sub()
-                    MainScreen.Button9.PerformClick()
+                    MainScreen.ButtonOptions.PerformClick()
                     OptionsScreen.FontSizeTextBox.Text = Size
                     MessageOf(Sub() Click(OptionsScreen.ButtonSave))
-                    MainScreen.Button9.PerformClick()
+                    MainScreen.ButtonOptions.PerformClick()
                     Expect(Expected, OptionsScreen.Button1.Font.Size, "options screen's size for <" & Size & ">")
                     OptionsScreen.ButtonCancel.PerformClick()
-                    MainScreen.ButtonOpen.PerformClick()
+                    MainScreen.ButtonHelp.PerformClick()
                     Expect(Expected, Global.ElveZo.HELPParse1.DefInstance.Button1.Font.Size, "help screen's size for <" & Size & ">")
                     Press(Named(Global.ElveZo.HELPParse1.DefInstance, "ButtonBack"))
                 End Sub)

@@ -44,10 +44,10 @@ Partial Class HELPParse1
     Friend WithEvents FontNameTextBox As System.Windows.Forms.TextBox
     Friend WithEvents IDLabel As System.Windows.Forms.Label
     Private WithEvents richTextBox1 As System.Windows.Forms.RichTextBox
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonMail As System.Windows.Forms.Button
     Private WithEvents ButtonEula As System.Windows.Forms.Button
     Private WithEvents ButtonBack As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonWebSite As System.Windows.Forms.Button
 
     'NOTE: The following procedure is required by the Windows Form Designer
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -84,9 +84,9 @@ Partial Class HELPParse1
         Me.FontSizeTextBox = New System.Windows.Forms.TextBox()
         Me.FontNameTextBox = New System.Windows.Forms.TextBox()
         Me.IDLabel = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.ButtonWebSite = New System.Windows.Forms.Button()
         Me.richTextBox1 = New System.Windows.Forms.RichTextBox()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.ButtonMail = New System.Windows.Forms.Button()
         Me.ButtonEula = New System.Windows.Forms.Button()
         Me.ButtonBack = New System.Windows.Forms.Button()
         CType(Me.DB1DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -334,16 +334,16 @@ Partial Class HELPParse1
         Me.IDLabel.TabIndex = 57
         Me.IDLabel.Text = "ID"
         '
-        'Button1
+        'ButtonWebSite
         '
-        Me.Button1.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Button1.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(12, 12)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(230, 28)
-        Me.Button1.TabIndex = 58
-        Me.Button1.Text = "www.AllaVan.Biz"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.ButtonWebSite.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.ButtonWebSite.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ButtonWebSite.Location = New System.Drawing.Point(12, 12)
+        Me.ButtonWebSite.Name = "ButtonWebSite"
+        Me.ButtonWebSite.Size = New System.Drawing.Size(230, 28)
+        Me.ButtonWebSite.TabIndex = 58
+        Me.ButtonWebSite.Text = "www.AllaVan.Biz"
+        Me.ButtonWebSite.UseVisualStyleBackColor = False
         '
         'richTextBox1
         '
@@ -354,16 +354,16 @@ Partial Class HELPParse1
         Me.richTextBox1.TabIndex = 149
         Me.richTextBox1.Text = resources.GetString("richTextBox1.Text")
         '
-        'Button2
+        'ButtonMail
         '
-        Me.Button2.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Button2.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline)
-        Me.Button2.Location = New System.Drawing.Point(262, 12)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(230, 28)
-        Me.Button2.TabIndex = 150
-        Me.Button2.Text = "info@AllaVan.Biz"
-        Me.Button2.UseVisualStyleBackColor = False
+        Me.ButtonMail.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.ButtonMail.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline)
+        Me.ButtonMail.Location = New System.Drawing.Point(262, 12)
+        Me.ButtonMail.Name = "ButtonMail"
+        Me.ButtonMail.Size = New System.Drawing.Size(230, 28)
+        Me.ButtonMail.TabIndex = 150
+        Me.ButtonMail.Text = "info@AllaVan.Biz"
+        Me.ButtonMail.UseVisualStyleBackColor = False
         '
         'ButtonEula
         '
@@ -396,9 +396,9 @@ Partial Class HELPParse1
         Me.ClientSize = New System.Drawing.Size(1197, 708)
         Me.Controls.Add(Me.ButtonBack)
         Me.Controls.Add(Me.ButtonEula)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.ButtonMail)
         Me.Controls.Add(Me.richTextBox1)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.ButtonWebSite)
         Me.Controls.Add(Me.IDLabel)
         Me.Controls.Add(Me.BackColorLabel)
         Me.Controls.Add(Me.FontColorLabel)

@@ -60,8 +60,8 @@ Partial Friend Class HELPParse1 : Inherits Form
         Me.FontColorLabel.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
         Me.BackColorLabel.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
         'buttons
-        Me.Button1.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
-        Me.Button2.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
+        Me.ButtonWebSite.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
+        Me.ButtonMail.Font = New Font(FontNameTextBox.Text, FontSizeOf(FontSizeTextBox.Text), FontStyle.Bold)
 
         ' The colour text may be an HTML hex value such as "#F5F5DC" or a known colour name such
         ' as "Beige".
@@ -75,12 +75,12 @@ Partial Friend Class HELPParse1 : Inherits Form
         Me.TableAdapterManager.UpdateAll(Me.DB1DataSet)
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub ButtonWebSite_Click(sender As Object, e As EventArgs) Handles ButtonWebSite.Click
         Dim Link As String = "http://www.AllaVan.Biz"
         System.Diagnostics.Process.Start(Link)
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub ButtonMail_Click(sender As Object, e As EventArgs) Handles ButtonMail.Click
         Dim objProcess As New System.Diagnostics.Process()
         objProcess.StartInfo.FileName = "mailto:info@AllaVan.Biz?subject=Email from Correct Email 8.1&body=Email from Correct Email 8.1"
         objProcess.Start()

@@ -162,7 +162,7 @@ Module Module1
     End Sub
     ''' <summary>
     ''' Same scheme for the options screen, which has no Back_ColorTextBox here. Its back colour
-    ''' comes from ComboBox1's text instead.
+    ''' comes from ComboBoxBackColor's text instead.
     ''' </summary>
     Public Sub ChangeOptions1FontsAndColors()
 
@@ -181,14 +181,14 @@ Module Module1
             Options1.FontSizeLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
             Options1.FontColorLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
             Options1.BackColorLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
-            Options1.Button1.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
+            Options1.ButtonChangeFonts.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
 
-            ' ComboBox1 is refonted along with the text boxes, so its list uses the chosen style
+            ' ComboBoxBackColor is refonted along with the text boxes, so its list uses the chosen style
             ' as well.
-            Options1.ComboBox1.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
-            ' The colour text is read from ComboBox1, so the combo box must hold a value FromHtml
+            Options1.ComboBoxBackColor.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
+            ' The colour text is read from ComboBoxBackColor, so the combo box must hold a value FromHtml
             ' understands, such as "#FFFFFF" or "White".
-            Options1.BackColor = System.Drawing.ColorTranslator.FromHtml(Options1.ComboBox1.Text)
+            Options1.BackColor = System.Drawing.ColorTranslator.FromHtml(Options1.ComboBoxBackColor.Text)
 
         End If
 
@@ -207,10 +207,10 @@ Module Module1
             Options1.FontSizeLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
             Options1.FontColorLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
             Options1.BackColorLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
-            Options1.Button1.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
+            Options1.ButtonChangeFonts.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
 
-            Options1.ComboBox1.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
-            Options1.BackColor = System.Drawing.ColorTranslator.FromHtml(Options1.ComboBox1.Text)
+            Options1.ComboBoxBackColor.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
+            Options1.BackColor = System.Drawing.ColorTranslator.FromHtml(Options1.ComboBoxBackColor.Text)
 
         End If
 
@@ -229,16 +229,16 @@ Module Module1
             Options1.FontSizeLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
             Options1.FontColorLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
             Options1.BackColorLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
-            Options1.Button1.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
+            Options1.ButtonChangeFonts.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
 
-            Options1.ComboBox1.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
-            Options1.BackColor = System.Drawing.ColorTranslator.FromHtml(Options1.ComboBox1.Text)
+            Options1.ComboBoxBackColor.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
+            Options1.BackColor = System.Drawing.ColorTranslator.FromHtml(Options1.ComboBoxBackColor.Text)
 
         End If
 
     End Sub
     ''' <summary>
-    ''' Same scheme for the help screen. Only the settings fields, their labels and Button1 are
+    ''' Same scheme for the help screen. Only the settings fields, their labels and ButtonWebSite are
     ''' refonted; no lists or check boxes are touched.
     ''' </summary>
     Public Sub ChangeHELPParse1FontsAndColors()
@@ -259,7 +259,7 @@ Module Module1
             HELPParse1.FontSizeLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
             HELPParse1.FontColorLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
             HELPParse1.BackColorLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
-            HELPParse1.Button1.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
+            HELPParse1.ButtonWebSite.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
 
             ' Runs after the fonts, so an invalid colour text throws with the new fonts already in
             ' place.
@@ -283,7 +283,7 @@ Module Module1
             HELPParse1.FontSizeLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
             HELPParse1.FontColorLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
             HELPParse1.BackColorLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
-            HELPParse1.Button1.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
+            HELPParse1.ButtonWebSite.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
 
             HELPParse1.BackColor = System.Drawing.ColorTranslator.FromHtml(HELPParse1.Back_ColorTextBox.Text)
 
@@ -305,7 +305,7 @@ Module Module1
             HELPParse1.FontSizeLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)
             HELPParse1.FontColorLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)
             HELPParse1.BackColorLabel.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)
-            HELPParse1.Button1.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)
+            HELPParse1.ButtonWebSite.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)
 
             HELPParse1.BackColor = System.Drawing.ColorTranslator.FromHtml(HELPParse1.Back_ColorTextBox.Text)
 

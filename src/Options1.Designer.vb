@@ -46,7 +46,7 @@ Partial Class Options1
         Me.FontSizeTextBox = New System.Windows.Forms.TextBox()
         Me.FontStyleTextBox = New System.Windows.Forms.TextBox()
         Me.FontColorTextBox = New System.Windows.Forms.TextBox()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.ButtonChangeFonts = New System.Windows.Forms.Button()
         Me.ColorDialog1 = New System.Windows.Forms.ColorDialog()
         Me.FontNameLabel = New System.Windows.Forms.Label()
         Me.FontSizeLabel = New System.Windows.Forms.Label()
@@ -54,7 +54,7 @@ Partial Class Options1
         Me.IDLabel = New System.Windows.Forms.Label()
         Me.FontColorLabel = New System.Windows.Forms.Label()
         Me.BackColorLabel = New System.Windows.Forms.Label()
-        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.ComboBoxBackColor = New System.Windows.Forms.ComboBox()
         Me.ButtonSave = New System.Windows.Forms.Button()
         Me.ButtonCancel = New System.Windows.Forms.Button()
         Me.ResetToDefaultButton = New System.Windows.Forms.Button()
@@ -249,15 +249,15 @@ Partial Class Options1
         Me.FontColorTextBox.Size = New System.Drawing.Size(260, 23)
         Me.FontColorTextBox.TabIndex = 10
         '
-        'Button1
+        'ButtonChangeFonts
         '
-        Me.Button1.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Bold)
-        Me.Button1.Location = New System.Drawing.Point(752, 52)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(260, 26)
-        Me.Button1.TabIndex = 13
-        Me.Button1.Text = "Change &Fonts Name, Size and Color"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.ButtonChangeFonts.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.ButtonChangeFonts.Location = New System.Drawing.Point(752, 52)
+        Me.ButtonChangeFonts.Name = "ButtonChangeFonts"
+        Me.ButtonChangeFonts.Size = New System.Drawing.Size(260, 26)
+        Me.ButtonChangeFonts.TabIndex = 13
+        Me.ButtonChangeFonts.Text = "Change &Fonts Name, Size and Color"
+        Me.ButtonChangeFonts.UseVisualStyleBackColor = True
         '
         'FontNameLabel
         '
@@ -319,15 +319,15 @@ Partial Class Options1
         Me.BackColorLabel.TabIndex = 21
         Me.BackColorLabel.Text = "Back Color:"
         '
-        'ComboBox1
+        'ComboBoxBackColor
         '
-        Me.ComboBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OptionsBindingSource, "Back Color", True))
-        Me.ComboBox1.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Bold)
-        Me.ComboBox1.FormattingEnabled = True
-        Me.ComboBox1.Location = New System.Drawing.Point(473, 160)
-        Me.ComboBox1.Name = "ComboBox1"
-        Me.ComboBox1.Size = New System.Drawing.Size(260, 23)
-        Me.ComboBox1.TabIndex = 22
+        Me.ComboBoxBackColor.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OptionsBindingSource, "Back Color", True))
+        Me.ComboBoxBackColor.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.ComboBoxBackColor.FormattingEnabled = True
+        Me.ComboBoxBackColor.Location = New System.Drawing.Point(473, 160)
+        Me.ComboBoxBackColor.Name = "ComboBoxBackColor"
+        Me.ComboBoxBackColor.Size = New System.Drawing.Size(260, 23)
+        Me.ComboBoxBackColor.TabIndex = 22
         '
         'ButtonSave
         '
@@ -469,14 +469,14 @@ Partial Class Options1
         Me.Controls.Add(Me.ResetToDefaultButton)
         Me.Controls.Add(Me.ButtonCancel)
         Me.Controls.Add(Me.ButtonSave)
-        Me.Controls.Add(Me.ComboBox1)
+        Me.Controls.Add(Me.ComboBoxBackColor)
         Me.Controls.Add(Me.BackColorLabel)
         Me.Controls.Add(Me.FontColorLabel)
         Me.Controls.Add(Me.IDLabel)
         Me.Controls.Add(Me.FontStyleLabel)
         Me.Controls.Add(Me.FontSizeLabel)
         Me.Controls.Add(Me.FontNameLabel)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.ButtonChangeFonts)
         Me.Controls.Add(Me.FontColorTextBox)
         Me.Controls.Add(Me.FontStyleTextBox)
         Me.Controls.Add(Me.FontSizeTextBox)
@@ -520,7 +520,7 @@ Partial Class Options1
     Friend WithEvents FontSizeTextBox As TextBox
     Friend WithEvents FontStyleTextBox As TextBox
     Friend WithEvents FontColorTextBox As TextBox
-    Friend WithEvents Button1 As Button
+    Friend WithEvents ButtonChangeFonts As Button
     Friend WithEvents ColorDialog1 As ColorDialog
     Friend WithEvents FontNameLabel As Label
     Friend WithEvents FontSizeLabel As Label
@@ -528,7 +528,7 @@ Partial Class Options1
     Friend WithEvents IDLabel As Label
     Friend WithEvents FontColorLabel As Label
     Friend WithEvents BackColorLabel As Label
-    Friend WithEvents ComboBox1 As ComboBox
+    Friend WithEvents ComboBoxBackColor As ComboBox
     Friend WithEvents ButtonSave As Button
     Friend WithEvents ButtonCancel As Button
     Private WithEvents ResetToDefaultButton As Button

@@ -18,21 +18,21 @@ Public Class Options1
         Next
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Options1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Fill runs first so the bound controls have a row to show.
         Me.OptionsTableAdapter.Fill(Me.DB1DataSet.Options)
         'Formater le formulaire Options1
         ChangeOptions1FontsAndColors()
 
-        'Populate the ComboBox1 with the colour names
+        'Populate the ComboBoxBackColor with the colour names
         Dim i As String
         Dim colors() As String = [Enum].GetNames(GetType(KnownColor))
         For Each i In colors
-            ComboBox1.Items.Add(i)
+            ComboBoxBackColor.Items.Add(i)
         Next i
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click 'Change Fonts for Options1 Form
+    Private Sub ButtonChangeFonts_Click(sender As Object, e As EventArgs) Handles ButtonChangeFonts.Click 'Change Fonts for Options1 Form
         'Set a font then set the new font to all the textbox, label on the form change the Fonts name and size.
         Dim aFontDialog As New FontDialog
         If aFontDialog.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
@@ -45,9 +45,9 @@ Public Class Options1
             FontSizeTextBox.Font = aFontDialog.Font
             FontStyleTextBox.Font = aFontDialog.Font
             FontColorTextBox.Font = aFontDialog.Font
-            Button1.Font = aFontDialog.Font
+            ButtonChangeFonts.Font = aFontDialog.Font
             ResetToDefaultButton.Font = aFontDialog.Font
-            ComboBox1.Font = aFontDialog.Font
+            ComboBoxBackColor.Font = aFontDialog.Font
             Label7.Font = aFontDialog.Font
             CheckBoxEdu.Font = aFontDialog.Font
             CheckBoxGov.Font = aFontDialog.Font
@@ -64,9 +64,9 @@ Public Class Options1
         BackColor = ColorDialog1.Color
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
+    Private Sub ComboBoxBackColor_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxBackColor.SelectedIndexChanged
         'Change the color selecting a color name in a comboBox1
-        Me.BackColor = System.Drawing.ColorTranslator.FromHtml(ComboBox1.Text)
+        Me.BackColor = System.Drawing.ColorTranslator.FromHtml(ComboBoxBackColor.Text)
     End Sub
 
     Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
@@ -92,9 +92,9 @@ Public Class Options1
         FontNameTextBox.Text = "Calibri"
         FontSizeTextBox.Text = "10"
         FontColorTextBox.Text = "Black"
-        ' The form colour is set directly, and ComboBox1.Text carries the value into the bound
+        ' The form colour is set directly, and ComboBoxBackColor.Text carries the value into the bound
         ' "Back Color" column once Save commits it.
         Me.BackColor = Color.FromName("SteelBlue")
-        ComboBox1.Text = "SteelBlue"
+        ComboBoxBackColor.Text = "SteelBlue"
     End Sub
 End Class

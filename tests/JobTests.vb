@@ -109,8 +109,8 @@ Module JobTests
                 OptionsScreen.FontNameTextBox.Text = "Arial"
                 OptionsScreen.CheckBoxEdu.Focus()
                 OptionsScreen.CheckBoxEdu.Checked = True
-                OptionsScreen.ComboBox1.Focus()
-                OptionsScreen.ComboBox1.SelectedItem = "Aquamarine"
+                OptionsScreen.ComboBoxBackColor.Focus()
+                OptionsScreen.ComboBoxBackColor.SelectedItem = "Aquamarine"
                 Expect(Color.Aquamarine.ToArgb(), OptionsScreen.BackColor.ToArgb(), "picked colour")
                 Expect("Before changes take effect you need to restart the program.", MessageOf(Sub() Click(OptionsScreen.ButtonSave)), "message")
                 Expect(False, OptionsScreen.Visible, "options screen open")
@@ -140,7 +140,7 @@ Module JobTests
         MainScreen.ButtonOptions.PerformClick()
         OptionsScreen.FontNameTextBox.Text = "Arial"
         Press(Named(OptionsScreen, "ResetToDefaultButton"))
-        Expect("Calibri|10|Black|SteelBlue", String.Join("|", OptionsScreen.FontNameTextBox.Text, OptionsScreen.FontSizeTextBox.Text, OptionsScreen.FontColorTextBox.Text, OptionsScreen.ComboBox1.Text), "defaults")
+        Expect("Calibri|10|Black|SteelBlue", String.Join("|", OptionsScreen.FontNameTextBox.Text, OptionsScreen.FontSizeTextBox.Text, OptionsScreen.FontColorTextBox.Text, OptionsScreen.ComboBoxBackColor.Text), "defaults")
         Expect(Color.SteelBlue.ToArgb(), OptionsScreen.BackColor.ToArgb(), "back colour")
         OptionsScreen.ButtonCancel.PerformClick()
     End Sub
@@ -149,7 +149,7 @@ Module JobTests
         MainScreen.ButtonHelp.PerformClick()
         Dim Help = Global.ElveZo.HELPParse1.DefInstance
         Expect(Color.SteelBlue.ToArgb(), Help.BackColor.ToArgb(), "back colour")
-        Expect(New Font("Calibri", 10, FontStyle.Bold), Help.Button1.Font, "button font")
+        Expect(New Font("Calibri", 10, FontStyle.Bold), Help.ButtonWebSite.Font, "button font")
         Press(Named(Help, "ButtonBack"))
     End Sub
 End Module

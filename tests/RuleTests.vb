@@ -84,10 +84,10 @@ Module RuleTests
                     OptionsScreen.FontSizeTextBox.Text = Size
                     MessageOf(Sub() Click(OptionsScreen.ButtonSave))
                     MainScreen.ButtonOptions.PerformClick()
-                    Expect(Expected, OptionsScreen.Button1.Font.Size, "options screen's size for <" & Size & ">")
+                    Expect(Expected, OptionsScreen.ButtonChangeFonts.Font.Size, "options screen's size for <" & Size & ">")
                     OptionsScreen.ButtonCancel.PerformClick()
                     MainScreen.ButtonHelp.PerformClick()
-                    Expect(Expected, Global.ElveZo.HELPParse1.DefInstance.Button1.Font.Size, "help screen's size for <" & Size & ">")
+                    Expect(Expected, Global.ElveZo.HELPParse1.DefInstance.ButtonWebSite.Font.Size, "help screen's size for <" & Size & ">")
                     Press(Named(Global.ElveZo.HELPParse1.DefInstance, "ButtonBack"))
                 End Sub)
             Try

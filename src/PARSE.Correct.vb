@@ -23,8 +23,8 @@ Partial Public Class PARSE
 
         Else
             PictureBox1.Visible = True
-            Dim TEMPBACK As String
-            TEMPBACK = My.Application.Info.DirectoryPath
+            Dim AppFolder As String
+            AppFolder = My.Application.Info.DirectoryPath
 
             ' All three lists are emptied before the run, so List1 is refilled only with kept
             ' entries and the counts shown at the end cover this run alone.
@@ -43,7 +43,7 @@ Partial Public Class PARSE
             ExecutionTimeCounterLabel.Text = starttime.ToString
 
 
-            Dim Files03 As Integer
+            Dim Position As Integer
 
             ' Entries longer than the track bar value are rejected unless they carry one of the
             ' exempt prefixes tested below.
@@ -57,7 +57,7 @@ Partial Public Class PARSE
                 FileClose(1)
                 ' The exclusion file must sit in the application folder as EXCLLIST.TXT; FileOpen
                 ' throws if it is missing.
-                Current2 = TEMPBACK & "\" & "EXCLLIST.TXT"
+                Current2 = AppFolder & "\" & "EXCLLIST.TXT"
                 FileOpen(2, Current2, OpenMode.Input)
                 ' This pass only fills List2 for display and counting, and it leaves file 2 at its
                 ' end. The check of each entry against the file reads file 2 again and reopens it
@@ -73,44 +73,44 @@ Partial Public Class PARSE
                 ' matches neither test is not read, and the run ends with empty lists.
                 If Strings.UCase(Strings.Right(Current1, 5)) = Strings.UCase(".xlsx") Then
 
-                    Dim x1 As Object
-                    Dim xp1 As Object
-                    Dim x2 As Object
+                    Dim xlApp As Object
+                    Dim xlWorkBook As Object
+                    Dim xlWorkSheet As Object
                     ' Late-bound COM automation, so Excel must be installed. Every member call on
                     ' these objects is resolved at run time.
-                    x1 = CreateObject("Excel.Application")
-                    xp1 = x1.Workbooks.Open(Current1)
-                    x2 = xp1.Worksheets(1)
+                    xlApp = CreateObject("Excel.Application")
+                    xlWorkBook = xlApp.Workbooks.Open(Current1)
+                    xlWorkSheet = xlWorkBook.Worksheets(1)
                     Dim iRowCount As Integer = 1
-                    ' e1 starts as a cell address only so the While condition holds on entry.
+                    ' strCell starts as a cell address only so the While condition holds on entry.
                     ' Inside the loop it holds the cell text, so the loop also stops after an
                     ' empty string is read.
-                    Dim e1 As String = "A" & System.Convert.ToString(iRowCount)
-                    Do While e1 <> ""
+                    Dim strCell As String = "A" & System.Convert.ToString(iRowCount)
+                    Do While strCell <> ""
                         ' Reads row iRowCount + 1, so the first cell read is A2 and row 1 is never
                         ' read.
-                        e1 = "A" & System.Convert.ToString(iRowCount + 1)
+                        strCell = "A" & System.Convert.ToString(iRowCount + 1)
                         ' An empty cell returns no value, so the ToString call below fails. The
                         ' jump to label 100 is the normal way this loop ends. Any other error in
                         ' the loop also lands there and ends the read.
                         On Error GoTo 100
-                        Dim mycell As Object = x2.Range(e1)
-                        e1 = mycell.Value.ToString
-                        Dim mystring = e1.ToString
+                        Dim xlCell As Object = xlWorkSheet.Range(strCell)
+                        strCell = xlCell.Value.ToString
+                        Dim mystring = strCell.ToString
                         TextLine1 = mystring
 
                         CHAR1 = Strings.Left(TextLine1, 1)
                         LineLen = Strings.Len(TextLine1)
                         AddOkW = True
                         Flag1 = False
-                        Files03 = 1
+                        Position = 1
                         ' Flag1 only records whether an '@' appears at all. The number of '@'
                         ' signs is counted later.
-                        Do While Files03 < LineLen + 1
-                            If Strings.Mid(TextLine1, Files03, 1) = "@" Then
+                        Do While Position < LineLen + 1
+                            If Strings.Mid(TextLine1, Position, 1) = "@" Then
                                 Flag1 = True
                             End If
-                            Files03 = Files03 + 1
+                            Position = Position + 1
                         Loop
 
 
@@ -297,11 +297,11 @@ Partial Public Class PARSE
                         End If
 
 
-                        Files03 = 1
-                        ' The Contains tests do not depend on Files03, so repeating them for every
+                        Position = 1
+                        ' The Contains tests do not depend on Position, so repeating them for every
                         ' character gives the same result as one pass. The loop matters only for
                         ' counting '@' signs.
-                        Do While Files03 < LineLen + 1
+                        Do While Position < LineLen + 1
                             If TextLine1.Contains("#") Or TextLine1.Contains("$") Or TextLine1.Contains("%") Or TextLine1.Contains("^") Or TextLine1.Contains("*") Or TextLine1.Contains(":") Or TextLine1.Contains(";") Then
                                 AddOkW = False
                             End If
@@ -311,7 +311,7 @@ Partial Public Class PARSE
                             If TextLine1.Contains("?") Or TextLine1.Contains("/") Or TextLine1.Contains("}") Or TextLine1.Contains(",") Or TextLine1.Contains("?") Then
                                 AddOkW = False
                             End If
-                            If Strings.Mid(TextLine1, Files03, 1) = "@" Then
+                            If Strings.Mid(TextLine1, Position, 1) = "@" Then
                                 AmpCount = AmpCount + 1
                                 ' More than one '@' rejects the entry. AmpCount is reset after the
                                 ' loop, so the count never carries over to the next entry.
@@ -319,7 +319,7 @@ Partial Public Class PARSE
                                     AddOkW = False
                                 End If
                             End If
-                            Files03 = Files03 + 1
+                            Position = Position + 1
                         Loop
                         AmpCount = 0
 
@@ -365,8 +365,8 @@ Partial Public Class PARSE
 
                         iRowCount = iRowCount + 1
                     Loop
-100:                x1.DisplayAlerts = False
-                    x1.Quit()
+100:                xlApp.DisplayAlerts = False
+                    xlApp.Quit()
 
                 End If
 

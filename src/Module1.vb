@@ -11,7 +11,7 @@ Module Module1
         ' Text, so every control gets the same size. FontSizeOf takes whole and fractional sizes
         ' and gives 10 for an empty box. An unknown font name does not throw; GDI+ substitutes a
         ' default family.
-        If PARSE.FontStyleTextBox.Text.ToString = "Bold" Then
+        If PARSE.FontStyleTextBox.Text = "Bold" Then
 
             PARSE.IDTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
             PARSE.FontNameTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Bold)
@@ -62,7 +62,7 @@ Module Module1
 
         ' Same steps as the Bold block, using FontStyle.Regular. Only one of the three blocks can
         ' match because the style is compared for equality.
-        If PARSE.FontStyleTextBox.Text.ToString = "Regular" Then
+        If PARSE.FontStyleTextBox.Text = "Regular" Then
 
             PARSE.IDTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
             PARSE.FontNameTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Regular)
@@ -111,7 +111,7 @@ Module Module1
         End If
 
         ' Italic counterpart of the two blocks above.
-        If PARSE.FontStyleTextBox.Text.ToString = "Italic" Then
+        If PARSE.FontStyleTextBox.Text = "Italic" Then
 
             PARSE.IDTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
             PARSE.FontNameTextBox.Font = New Font(PARSE.FontNameTextBox.Text, FontSizeOf(PARSE.FontSizeTextBox.Text), FontStyle.Italic)
@@ -166,7 +166,7 @@ Module Module1
     ''' </summary>
     Public Sub ChangeOptions1FontsAndColors()
 
-        If Options1.FontStyleTextBox.Text.ToString = "Bold" Then
+        If Options1.FontStyleTextBox.Text = "Bold" Then
 
             Options1.IDTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
             Options1.FontNameTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
@@ -192,7 +192,7 @@ Module Module1
 
         End If
 
-        If Options1.FontStyleTextBox.Text.ToString = "Regular" Then
+        If Options1.FontStyleTextBox.Text = "Regular" Then
 
             Options1.IDTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
             Options1.FontNameTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Regular)
@@ -214,7 +214,7 @@ Module Module1
 
         End If
 
-        If Options1.FontStyleTextBox.Text.ToString = "Italic" Then
+        If Options1.FontStyleTextBox.Text = "Italic" Then
 
             Options1.IDTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
             Options1.FontNameTextBox.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Italic)
@@ -243,7 +243,7 @@ Module Module1
     ''' </summary>
     Public Sub ChangeHELPParse1FontsAndColors()
 
-        If HELPParse1.FontStyleTextBox.Text.ToString = "Bold" Then
+        If HELPParse1.FontStyleTextBox.Text = "Bold" Then
 
             HELPParse1.IDTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
             HELPParse1.FontNameTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Bold)
@@ -267,7 +267,7 @@ Module Module1
 
         End If
 
-        If HELPParse1.FontStyleTextBox.Text.ToString = "Regular" Then
+        If HELPParse1.FontStyleTextBox.Text = "Regular" Then
 
             HELPParse1.IDTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
             HELPParse1.FontNameTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Regular)
@@ -289,7 +289,7 @@ Module Module1
 
         End If
 
-        If HELPParse1.FontStyleTextBox.Text.ToString = "Italic" Then
+        If HELPParse1.FontStyleTextBox.Text = "Italic" Then
 
             HELPParse1.IDTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)
             HELPParse1.FontNameTextBox.Font = New Font(HELPParse1.FontNameTextBox.Text, FontSizeOf(HELPParse1.FontSizeTextBox.Text), FontStyle.Italic)

@@ -41,7 +41,7 @@ Public Class Options1
             FontNameTextBox.Font = aFontDialog.Font
             ' Only the font name goes into a bound field; the size and style boxes take the new
             ' font for display only.
-            FontNameTextBox.Text = aFontDialog.Font.Name.ToString
+            FontNameTextBox.Text = aFontDialog.Font.Name
             FontSizeTextBox.Font = aFontDialog.Font
             FontStyleTextBox.Font = aFontDialog.Font
             FontColorTextBox.Font = aFontDialog.Font

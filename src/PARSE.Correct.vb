@@ -65,7 +65,6 @@ Partial Public Class PARSE
                 Do While Not EOF(2)
                     TextLine1 = LineInput(2)
                     List2.Items.Add(TextLine1)
-                    REJECT1 = TextLine1
                     I = I + 1
                 Loop
 
@@ -96,8 +95,7 @@ Partial Public Class PARSE
                         On Error GoTo 100
                         Dim xlCell As Object = xlWorkSheet.Range(strCell)
                         strCell = xlCell.Value.ToString
-                        Dim mystring = strCell.ToString
-                        TextLine1 = mystring
+                        TextLine1 = strCell
 
                         CHAR1 = Strings.Left(TextLine1, 1)
                         LineLen = Strings.Len(TextLine1)

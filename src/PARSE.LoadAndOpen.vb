@@ -39,7 +39,7 @@ Partial Public Class PARSE
     End Sub
 
     Private Sub ButtonEditExclusionList_Click(sender As Object, e As EventArgs) Handles ButtonEditExclusionList.Click
-        Dim varReturn As Integer = Shell("Notepad.EXE   C:\Program Files\SylaVan.Biz\Correct Email 8\ExclList.Txt", AppWinStyle.NormalFocus)
+        Shell("Notepad.EXE   C:\Program Files\SylaVan.Biz\Correct Email 8\ExclList.Txt", AppWinStyle.NormalFocus)
 
     End Sub
 
@@ -52,7 +52,6 @@ Partial Public Class PARSE
         ProgressBar1.Maximum = 500
         ProgressBar1.Value = 0
         Me.Text = "Correct Email 8.1"
-        Me.Text = Me.Text.Trim
         Me.ResumeLayout(False)
         ChangeParseFontsAndColors()
 
@@ -98,7 +97,6 @@ Partial Public Class PARSE
         OpenFileDialog1.Filter = "txt files (*.txt)|*.txt|Comma delimited " &
             "(*.csv)|*.csv|Excel files (*.xlsx)|*.xlsx|All files (*.*)|*.*"
         Dim dr As System.Windows.Forms.DialogResult = OpenFileDialog1.ShowDialog()
-        Dim result As String = dr.ToString
         ' A cancelled dialog keeps the title and the list as they are.
         If dr = System.Windows.Forms.DialogResult.Cancel Then Exit Sub
 
@@ -117,7 +115,6 @@ Partial Public Class PARSE
             Dim xlCell
             Dim strCell As String
             Dim row As Integer
-            Dim mystr As String
             xlApp = CreateObject("Excel.Application")
             xlWorkBook = xlApp.Workbooks.Open(Current1)
             xlWorkSheet = xlWorkBook.Worksheets(1)
@@ -130,7 +127,6 @@ Partial Public Class PARSE
                 On Error GoTo 100
                 xlCell = xlWorkSheet.Range(strCell)
                 strCell = xlCell.Value.ToString
-                mystr = strCell.ToString
                 List1.Items.Add(strCell)
             Next
 100:        xlApp.DisplayAlerts = False

@@ -12,14 +12,14 @@ Partial Public Class PARSE
     Public duration As TimeSpan
 
     ''' <summary>
-    ''' Only LineLen, MaxLength, StringLen and AmpCount are Short. I, K and every name after
-    ''' AmpCount are Object, so operations on them are resolved at run time. A Short holds at most
+    ''' Only LineLen, MaxLength and AmpCount are Short. I and every name after AmpCount are
+    ''' Object, so operations on them are resolved at run time. A Short holds at most
     ''' 32767, so assigning a larger length raises an OverflowException.
     ''' </summary>
-    Dim I, K As Object, LineLen, MaxLength, StringLen, AmpCount As Short, TextLine2, CHAR1, REJECT1, REJECT2, TextLine1,
-LastStringE, LastStringW, Flag1, FirstC, LastC As Object
-    Dim AddOkW, AddOkE As Boolean
-    Dim Current1, Current2, String1, String2, String3, Temp1 As Object
+    Dim I As Object, LineLen, MaxLength, AmpCount As Short, TextLine2, CHAR1, TextLine1,
+LastStringW, Flag1 As Object
+    Dim AddOkW As Boolean
+    Dim Current1, Current2, Temp1 As Object
 
     Private Shared m_vb6FormDefInstance As PARSE
     Private Shared m_InitializingDefInstance As Boolean

@@ -25,11 +25,11 @@ Public Class Options1
         ChangeOptions1FontsAndColors()
 
         'Populate the ComboBoxBackColor with the colour names
-        Dim i As String
+        Dim colorName As String
         Dim colors() As String = [Enum].GetNames(GetType(KnownColor))
-        For Each i In colors
-            ComboBoxBackColor.Items.Add(i)
-        Next i
+        For Each colorName In colors
+            ComboBoxBackColor.Items.Add(colorName)
+        Next colorName
     End Sub
 
     Private Sub ButtonChangeFonts_Click(sender As Object, e As EventArgs) Handles ButtonChangeFonts.Click 'Change Fonts for Options1 Form

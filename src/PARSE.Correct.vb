@@ -344,9 +344,9 @@ Partial Public Class PARSE
                         If AddOkW = True And LastStringW <> TextLine1 Then
                             ' The value climbs by one per kept entry and wraps to 0 at 500, so the
                             ' bar cycles as an activity sign rather than showing real progress.
-                            If ProgressBar1.Value < 500 Then
+                            If ProgressBar1.Value < ProgressBar1.Maximum Then
                                 ProgressBar1.Value = ProgressBar1.Value + 1
-                                If ProgressBar1.Value = 500 Then
+                                If ProgressBar1.Value = ProgressBar1.Maximum Then
                                     ProgressBar1.Value = 0
                                 End If
                             End If
@@ -612,9 +612,9 @@ Partial Public Class PARSE
                         ' Kept, trimmed and skipped when the entry equals the previous kept one,
                         ' the same rules as in the workbook path.
                         If AddOkW = True And LastStringW <> TextLine1 Then
-                            If ProgressBar1.Value < 500 Then
+                            If ProgressBar1.Value < ProgressBar1.Maximum Then
                                 ProgressBar1.Value = ProgressBar1.Value + 1
-                                If ProgressBar1.Value = 500 Then
+                                If ProgressBar1.Value = ProgressBar1.Maximum Then
                                     ProgressBar1.Value = 0
                                 End If
                             End If
@@ -656,7 +656,7 @@ Partial Public Class PARSE
 
                 ' Fills the bar to mark the end of the run, whatever value the wrapping counter
                 ' had reached.
-                ProgressBar1.Value = 500
+                ProgressBar1.Value = ProgressBar1.Maximum
 
 
                 endtime = Date.Now

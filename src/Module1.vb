@@ -183,11 +183,11 @@ Module Module1
             Options1.BackColorLabel.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
             Options1.ButtonChangeFonts.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
 
-            ' ComboBoxBackColor is refonted along with the text boxes, so its list uses the chosen style
-            ' as well.
+            ' ComboBoxBackColor is refonted along with the text boxes, so its list uses the chosen
+            ' style as well.
             Options1.ComboBoxBackColor.Font = New Font(Options1.FontNameTextBox.Text, FontSizeOf(Options1.FontSizeTextBox.Text), FontStyle.Bold)
-            ' The colour text is read from ComboBoxBackColor, so the combo box must hold a value FromHtml
-            ' understands, such as "#FFFFFF" or "White".
+            ' The colour text is read from ComboBoxBackColor, so the combo box must hold a value
+            ' FromHtml understands, such as "#FFFFFF" or "White".
             Options1.BackColor = System.Drawing.ColorTranslator.FromHtml(Options1.ComboBoxBackColor.Text)
 
         End If
@@ -238,8 +238,8 @@ Module Module1
 
     End Sub
     ''' <summary>
-    ''' Same scheme for the help screen. Only the settings fields, their labels and ButtonWebSite are
-    ''' refonted; no lists or check boxes are touched.
+    ''' Same scheme for the help screen. Only the settings fields, their labels and ButtonWebSite
+    ''' are refonted; no lists or check boxes are touched.
     ''' </summary>
     Public Sub ChangeHELPParse1FontsAndColors()
 

@@ -65,7 +65,7 @@ Public Class Options1
     End Sub
 
     Private Sub ComboBoxBackColor_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxBackColor.SelectedIndexChanged
-        'Change the color selecting a color name in a comboBox1
+        'Change the color selecting a color name in ComboBoxBackColor
         Me.BackColor = System.Drawing.ColorTranslator.FromHtml(ComboBoxBackColor.Text)
     End Sub
 
@@ -92,8 +92,8 @@ Public Class Options1
         FontNameTextBox.Text = "Calibri"
         FontSizeTextBox.Text = "10"
         FontColorTextBox.Text = "Black"
-        ' The form colour is set directly, and ComboBoxBackColor.Text carries the value into the bound
-        ' "Back Color" column once Save commits it.
+        ' The form colour is set directly, and ComboBoxBackColor.Text carries the value into the
+        ' bound "Back Color" column once Save commits it.
         Me.BackColor = Color.FromName("SteelBlue")
         ComboBoxBackColor.Text = "SteelBlue"
     End Sub
